@@ -1,0 +1,359 @@
+Public Class statusForm
+    'Delegation für Form Instrumentenmenu zur Anzeigen der Sofware
+    Private Delegate Sub DelegationSoftware(ByVal software As String)
+    'Delegation für Form Instrumentenmenu zur Anzeigen der Automatischen Wetterübertragung
+    Private Delegate Sub DelegationUpdatetime(ByVal timestamp As String)
+    'Delegation für Form Instrumentenmenu zur Anzeigen des Upgrades
+    Private Delegate Sub DelegationUpgradeLabel(ByVal updatelevel As String)
+    'Delegation für Form Instrumentenmenu zur Eraeugung des LinkLabels
+    Private Delegate Sub DelegationUpgradeLinkLabel(ByVal updatelinklevel As String)
+    ' close event 
+    Private Sub closeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closeButton.Click
+        mainForm.Left = Me.Left
+        mainForm.Top = Me.Top
+        Me.Hide()
+        mainForm.Show()
+    End Sub
+    'Beim öffnen des Fenster die aktuellen Daten aus der Registry auslesen
+    Private Sub statusForm_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        Dim passwort As String
+        Dim lasttransfer As Object
+        Dim laststat As Object
+        Dim statustext As String = ""
+        lasttransfer = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "lastsend", Nothing)
+        laststat = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "laststat", Nothing)
+        Try
+            Dim showdate As Date = CDate(lasttransfer)
+            Dim showtext As String
+            showtext = CStr("  " & FormatDateTime(showdate, DateFormat.ShortDate) & " - " & FormatDateTime(showdate, DateFormat.LongTime))
+            TransferStatusItem.Text = showtext
+        Catch ex As Exception
+
+        End Try
+        Try
+            statustext = Trim(CStr(laststat))
+        Catch ex As Exception
+
+        End Try
+        If statustext = "OK" Then
+            MyawekasTransferImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+        Else
+            MyawekasTransferImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+        End If
+        'MD5-Hash des Kennworts berechnen (Passwort wird auf der Homepage als MD5-Hash gespeichert)
+        passwort = mainForm.MD5StringHash(Settingmenu.PasswordTextBox.Text)
+        'BGW asyncron starten (als Übergabewert wid der MD5-Hash des Passworts übergeben)
+        Try
+            Me.BackgroundWorker1.RunWorkerAsync(passwort)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    'Delegation zum Ausgeben der software im Instrumentenmenu
+    Private Sub SoftwareLabelSet(ByVal software As String)
+        SoftwareTextBox.Text = software
+    End Sub
+    'Delegation zum Ausgeben der automatischen Übertragungszeit im Instrumentenmenu
+    Private Sub AutoupdatetimeSet(ByVal timestap As String)
+        TransferAutoStatusItem.Text = timestap
+    End Sub
+
+    'Delegation zum Ausgeben des Upgradehinweises im Instrumentenmenu
+    Private Sub UpgradeLabelSet(ByVal updatelevel As String)
+        UpgradeLinkLabel.Visible = False
+        UpgradeLabel.Visible = True
+    End Sub
+
+    'Delegation zum Ausgeben des Upgradelinks im Instrumentenmenu
+    Private Sub UpgradeLinkLabelSet(ByVal updatelinklevel As String)
+        UpgradeLinkLabel.Visible = True
+        UpgradeLabel.Visible = False
+    End Sub
+
+    'Verbindung zur Homepage herstellen (Auslesen der automatischen Wetterdaten)
+    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Dim passwort As String = e.Argument.ToString
+        Dim user As String = ""
+        'ID (username) aus der Registry holen
+        Dim tempvalue As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "user", Nothing)
+        'String ID (username) erstellen
+        Try
+            user = CStr(tempvalue)
+        Catch ex As Exception
+
+        End Try
+        VerbindungImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+        Dim wc As New System.Net.WebClient
+
+        Try
+            Dim firstmark As String
+            Dim backvalue As String
+            Dim dataarray() As String
+            Dim serverstatus As String
+            Dim url As String
+            Dim userpassvalue As String
+            Dim softwareversionstrings() As String
+            Dim softwareversioniteml As String
+            Dim productversion As String = " "
+            Dim productversionarray() As String
+            Dim autoupdatetimestring As String
+            Dim lastuploadinteger As Integer
+            Dim statsendcode As String
+
+            url = "http://www.weathernet.example/extern/myawekas.php"
+            userpassvalue = "?val=" & user & ";" & passwort & ";"
+            url = url & userpassvalue
+            backvalue = wc.DownloadString(url)
+            VerbindungImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+            firstmark = Mid(backvalue, 1, 1)
+            RennovanTransferImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+            If firstmark = "#" Then
+                backvalue = Mid(backvalue, 2)
+                dataarray = Split(backvalue, ";")
+                serverstatus = dataarray(1)
+                Select Case serverstatus
+                    Case "-6"
+                        productversion = "Meteohub Direct Link"
+                    Case "-5"
+                        productversion = "Sun&Rain Direct Link"
+                    Case "-4"
+                        productversion = "WSWIN Direct Link"
+                    Case "-3"
+                        productversion = "Weather Display Direct Link"
+                    Case "-1"
+                        productversion = "WUHU Software"
+                    Case "0"
+                        productversion = Globaltexte.manualinput
+                    Case "1"
+                        productversion = "WSWIN rennovan.txt"
+                    Case "2"
+                        productversion = "Virtual Weather Station (°C, hPa, km/h)"
+                    Case "3"
+                        productversion = "Weather Display (rennovan.txt)"
+                    Case "4"
+                        productversion = "Davis WeatherLink"
+                    Case "5"
+                        productversion = "Heavy Weather Station"
+                    Case "6"
+                        productversion = "Weather Display (clientraw.txt)"
+                    Case "7"
+                        productversion = "Virtual Weather Station (°F, in, mph)"
+                    Case "8"
+                        productversion = "FreeWX"
+                    Case "9"
+                        productversion = "Cumulus"
+                    Case "10"
+                        productversion = "Webvind"
+                    Case "11"
+                        productversion = "Virtual Weather Station (°C, hPa, mph)"
+                    Case "12"
+                        productversion = "wview"
+                    Case "14"
+                        productversion = "Davis WeatherLink IP"
+                End Select
+                'Software Label (Delegation aufrufen)
+                If Me.InvokeRequired Then
+                    Dim d As New DelegationSoftware(AddressOf SoftwareLabelSet)
+                    Me.Invoke(d, "  " & productversion)
+                End If
+
+                softwareversioniteml = dataarray(3)
+                If softwareversioniteml = "1" Then
+                    AktivImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                Else
+                    AktivImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                End If
+                Dim upgradeversion As Integer = 0
+                statsendcode = dataarray(5)
+                softwareversionstrings = Split(statsendcode, ".")
+                Dim homepageversion As Integer = 0
+                Dim actuallyversion As Integer = 0
+                productversionarray = Split(Application.ProductVersion, ".")
+                homepageversion = CInt(softwareversionstrings(0)) * 100 + CInt(softwareversionstrings(1)) * 10 + CInt(softwareversionstrings(2))
+                actuallyversion = CInt(productversionarray(0)) * 100 + CInt(productversionarray(1)) * 10 + CInt(productversionarray(2))
+                If homepageversion > actuallyversion Then
+                    upgradeversion = 1
+                End If
+                If upgradeversion = 1 Then
+                    VersionImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    'Delegation zum anzeigen und verbergen des Links starten
+                    If Me.InvokeRequired Then
+                        Dim d As New DelegationUpgradeLinkLabel(AddressOf UpgradeLinkLabelSet)
+                        Me.Invoke(d, "  ")
+                    End If
+
+                Else
+                    VersionImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    'Delegation zum anzeigen und verbergen des Labels starten (Upgradehinweis)
+                    If Me.InvokeRequired Then
+                        Dim d As New DelegationUpgradeLabel(AddressOf UpgradeLabelSet)
+                        Me.Invoke(d, "  ")
+                    End If
+
+                End If
+
+                '##################################
+                '##  Berechnung des letzten Uploads
+                Dim referenzdate As Date = CDate("01.01.1970 00:00:00")
+                lastuploadinteger = CInt(dataarray(4))
+                autoupdatetimestring = ""
+                Dim timeZoneInfo As TimeZone = TimeZone.CurrentTimeZone
+                Dim datetoday As Date = Date.Now
+                Dim timeCorrect As TimeSpan = timeZoneInfo.GetUtcOffset(datetoday)
+                referenzdate = referenzdate.AddSeconds(lastuploadinteger)
+                referenzdate = referenzdate.Add(timeCorrect)
+                autoupdatetimestring = "  " & FormatDateTime(referenzdate, DateFormat.ShortDate) & " - " & FormatDateTime(referenzdate, DateFormat.LongTime)
+                autoupdatetimestring = autoupdatetimestring.ToString
+                If Me.InvokeRequired Then
+                    Dim d As New DelegationUpdatetime(AddressOf AutoupdatetimeSet)
+                    Me.Invoke(d, autoupdatetimestring)
+                End If
+                '##     Ende Timeberechnung
+                '###########################################
+
+                '##################
+                '##  Lock werte
+                '##################
+                If dataarray(6) = "1" Then
+                    Admin1Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                Else
+                    Admin1Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                End If
+
+                If dataarray(7) = "1" Then
+                    Admin2Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                Else
+                    Admin2Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                End If
+
+                If dataarray(8) = "1" Then
+                    Admin3Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                Else
+                    Admin3Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                End If
+
+                If dataarray(9) = "1" Then
+                    Admin4Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                Else
+                    Admin4Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                End If
+
+                If dataarray(10) = "1" Then
+                    Admin5Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                Else
+                    Admin5Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                End If
+
+                If dataarray(11) = "1" Then
+                    Admin6Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                Else
+                    Admin6Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                End If
+
+                If dataarray(12) = "1" Then
+                    Admin7Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                Else
+                    Admin7Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                End If
+
+                If dataarray(13) = "1" Then
+                    Admin8Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                Else
+                    Admin8Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                End If
+
+                If dataarray(14) = "1" Then
+                    Admin9Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                Else
+                    Admin9Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                End If
+
+            End If
+        Catch ex As Exception
+            VerbindungImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+        End Try
+
+    End Sub
+    ' upgradelinkklicked event
+    Private Sub UpgradeLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles UpgradeLinkLabel.LinkClicked
+        System.Diagnostics.Process.Start("http://www.weathernet.example/myawekas/setup.exe")
+    End Sub
+    ' Openmenuetool strip Setting
+    Private Sub EinstellungenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EinstellungenToolStripMenuItem.Click
+        Settingmenu.Show()
+        Settingmenu.Left = Me.Left
+        Settingmenu.Top = Me.Top
+        Me.Hide()
+    End Sub
+    ' Openmenuetoolstrip About
+    Private Sub UeberToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UeberToolStripMenuItem.Click
+        aboutForm.Show()
+        aboutForm.Left = Me.Left + 30
+        aboutForm.Top = Me.Top + 150
+    End Sub
+    'Close programm
+    Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click
+        aboutForm.Close()
+        Settingmenu.Close()
+        Me.Close()
+        mainForm.Close()
+    End Sub
+
+    Private Sub MeldenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MeldenToolStripMenuItem1.Click
+        mainForm.Show()
+        mainForm.Left = Me.Left
+        mainForm.Top = Me.Top
+        Me.Hide()
+    End Sub
+
+    Private Sub HilfeToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HilfeToolStripMenuItem1.Click
+        System.Diagnostics.Process.Start(Globaltexte.Helplink)
+    End Sub
+
+    Private Sub statusForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Location = mainForm.Location
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles InfoLinkLabel.LinkClicked
+        Try
+            Dim url As String
+            url = Globaltexte.Locklink & "?id=" & Settingmenu.IDTextBox.Text
+            System.Diagnostics.Process.Start(url)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub InstrumentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InstrumentToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/instrument.php?id=" & Settingmenu.IDTextBox.Text)
+    End Sub
+
+    Private Sub UebersichtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UebersichtToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/uebersicht.php?karte=" & Globaltexte.webmap & "&action=zoom&zoom=80&zoomold=80&x=" & Globaltexte.webmapx & "&y=" & Globaltexte.webmapy & "&up=" & Settingmenu.IDTextBox.Text)
+    End Sub
+
+    Private Sub TemperaturToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TemperaturToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/temp.php?karte=" & Globaltexte.webmap & "&action=zoom&zoom=80&zoomold=80&x=" & Globaltexte.webmapx & "&y=" & Globaltexte.webmapy & "&up=" & Settingmenu.IDTextBox.Text)
+    End Sub
+
+    Private Sub WindToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/wind.php?karte=" & Globaltexte.webmap & "&action=zoom&zoom=80&zoomold=80&x=" & Globaltexte.webmapx & "&y=" & Globaltexte.webmapy & "&up=" & Settingmenu.IDTextBox.Text)
+    End Sub
+
+    Private Sub LuftdruckToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LuftdruckToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/baro.php?karte=" & Globaltexte.webmap & "&action=zoom&zoom=80&zoomold=80&x=" & Globaltexte.webmapx & "&y=" & Globaltexte.webmapy & "&up=" & Settingmenu.IDTextBox.Text)
+    End Sub
+
+    Private Sub NiederschlagToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NiederschlagToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/regen.php?karte=" & Globaltexte.webmap & "&action=zoom&zoom=80&zoomold=80&x=" & Globaltexte.webmapx & "&y=" & Globaltexte.webmapy & "&up=" & Settingmenu.IDTextBox.Text)
+    End Sub
+
+    Private Sub SonneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SonneToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/sun.php?karte=" & Globaltexte.webmap & "&action=zoom&zoom=80&zoomold=80&x=" & Globaltexte.webmapx & "&y=" & Globaltexte.webmapy & "&up=" & Settingmenu.IDTextBox.Text)
+    End Sub
+
+    Private Sub SchneeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchneeToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/schnee.php?karte=" & Globaltexte.webmap & "&action=zoom&zoom=80&zoomold=80&x=" & Globaltexte.webmapx & "&y=" & Globaltexte.webmapy & "&up=" & Settingmenu.IDTextBox.Text)
+    End Sub
+End Class
