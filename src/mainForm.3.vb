@@ -286,7 +286,7 @@ Partial Public Class mainForm
             Dim statusmeldung As String
             Dim akt_zeit As DateTime = Now
             Dim zeit As String = CStr(Hour(akt_zeit)) & ":" & Format(Minute(akt_zeit), "00")
-            strArray = Format(Day(akt_zeit), "00") & "." & Format(Month(akt_zeit), "00") & "." & CStr(Year(akt_zeit))
+            strArray = Format(DateAndTime.Day(akt_zeit), "00") & "." & Format(Month(akt_zeit), "00") & "." & CStr(Year(akt_zeit))
 
 
             Try
@@ -357,7 +357,7 @@ Partial Public Class mainForm
         Dim statusmeldung As String
         Dim akt_zeit As DateTime = Now
         Dim Zeit As String = CStr(Hour(akt_zeit)) & ":" & Format(Minute(akt_zeit), "00")
-        strArray = Format(Day(akt_zeit), "00") & "." & Format(Month(akt_zeit), "00") & "." & CStr(Year(akt_zeit))
+        strArray = Format(DateAndTime.Day(akt_zeit), "00") & "." & Format(Month(akt_zeit), "00") & "." & CStr(Year(akt_zeit))
 
         winddir = WindrichtBox.SelectedIndex
         winddir = winddir * 45

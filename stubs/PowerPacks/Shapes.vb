@@ -1,0 +1,44 @@
+' Stand-in for the line shapes of Microsoft.VisualBasic.PowerPacks, which is not to be had here:
+' only the members that Settingmenu.Designer.vb and statusForm.Designer.vb use. ShapeContainer
+' is a transparent control that draws each LineShape it holds as a one-pixel line.
+Imports System.Collections.Generic
+Imports System.Drawing
+Imports System.Windows.Forms
+
+Namespace Microsoft.VisualBasic.PowerPacks
+
+    Public MustInherit Class Shape
+        Public Property Name As String
+        Friend MustOverride Sub Draw(ByVal g As Graphics)
+    End Class
+
+    Public Class LineShape
+        Inherits Shape
+        Public Property X1 As Integer
+        Public Property Y1 As Integer
+        Public Property X2 As Integer
+        Public Property Y2 As Integer
+
+        Friend Overrides Sub Draw(ByVal g As Graphics)
+            g.DrawLine(Pens.Black, X1, Y1, X2, Y2)
+        End Sub
+    End Class
+
+    Public Class ShapeContainer
+        Inherits UserControl
+        Public ReadOnly Property Shapes As New List(Of Shape)
+
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+            BackColor = Color.Transparent
+        End Sub
+
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            For Each s As Shape In Shapes
+                s.Draw(e.Graphics)
+            Next
+        End Sub
+    End Class
+
+End Namespace
