@@ -1,6 +1,6 @@
 ' Stand-in for the line shapes of Microsoft.VisualBasic.PowerPacks, which is not to be had here:
 ' only the members that Settingmenu.Designer.vb and statusForm.Designer.vb use. ShapeContainer
-' is a transparent control that draws each LineShape it holds as a one-pixel line.
+' draws each LineShape it holds as a one-pixel line on the form it is put on.
 Imports System.Collections.Generic
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -25,16 +25,21 @@ Namespace Microsoft.VisualBasic.PowerPacks
     End Class
 
     Public Class ShapeContainer
-        Inherits UserControl
+        Inherits Control
         Public ReadOnly Property Shapes As New List(Of Shape)
 
         Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
-            BackColor = Color.Transparent
+            ' The lines are drawn on the parent's own surface, beneath its controls, so that this
+            ' control needs no window of its own over the form.
+            Visible = False
         End Sub
 
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then AddHandler Parent.Paint, AddressOf PaintShapes
+        End Sub
+
+        Private Sub PaintShapes(ByVal sender As Object, ByVal e As PaintEventArgs)
             For Each s As Shape In Shapes
                 s.Draw(e.Graphics)
             Next
