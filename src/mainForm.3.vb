@@ -66,7 +66,7 @@ Partial Public Class mainForm
                     End Try
 
                     ' Luftdruck Einheit -------------------
-                    Dim baro_unit As String = Trim(Replace(arrStr(25), "<br>", "",,, CompareMethod.Binary))
+                    Dim baro_unit As String = Trim(Replace(arrStr(25), "<br>", "",,, CompareMethod.Binary)).Trim(ControlChars.Lf)
 
                     ' Luftdruck
                     str = Trim(Replace(arrStr(3), "<br>", "",,, CompareMethod.Binary))
@@ -84,7 +84,7 @@ Partial Public Class mainForm
                     End Try
 
                     ' Barometer Tendenz steady, falling slowly, falling rapidly, rising slowly, rising rapidly
-                    str = Trim(Replace(arrStr(9), "<br>", "",,, CompareMethod.Binary))
+                    str = Trim(Replace(arrStr(9), "<br>", "",,, CompareMethod.Binary)).Trim(ControlChars.Lf)
                     str = str.ToLower
                     If str = "rising rapidly" Then
                         WDtendenz = 2
@@ -104,7 +104,7 @@ Partial Public Class mainForm
 
 
                     ' Windgeschwindigkeit Einheit m/s, mph, kt, ---------
-                    Dim velocity_unit As String = Trim(Replace(arrStr(24), "<br>", "",,, CompareMethod.Binary))
+                    Dim velocity_unit As String = Trim(Replace(arrStr(24), "<br>", "",,, CompareMethod.Binary)).Trim(ControlChars.Lf)
 
                     ' Windgeschwindigkeit
                     str = Trim(Replace(arrStr(5), "<br>", "",,, CompareMethod.Binary))
@@ -156,7 +156,7 @@ Partial Public Class mainForm
                     End Try
 
                     ' Regen Rate Einheit
-                    Dim rain_unit As String = Trim(Replace(arrStr(26), "<br>", "",,, CompareMethod.Binary))
+                    Dim rain_unit As String = Trim(Replace(arrStr(26), "<br>", "",,, CompareMethod.Binary)).Trim(ControlChars.Lf)
 
                     ' Regen
                     str = Trim(Replace(arrStr(4), "<br>", "",,, CompareMethod.Binary))

@@ -447,7 +447,7 @@ Partial Public Class mainForm
 
         Try
             ' On empty input temp is not reset and keeps its previous value.
-            If tempStr <> "" Then temp = Convert.ToDouble(tempStr)
+            If tempStr <> "" Then temp = Convert.ToDouble(tempStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
             ' Any exception from parsing counts as an invalid entry. The method exits before the
             ' range check and leaves the previous temp value in place.
@@ -541,7 +541,7 @@ Partial Public Class mainForm
         baroStr = Replace(baroStr, ".", ",")
 
         Try
-            If baroStr <> "" Then baro = Convert.ToDouble(baroStr)
+            If baroStr <> "" Then baro = Convert.ToDouble(baroStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
             baroStatus.Image = MyRENNOVAN.Resources.fehler
             barofehler = 1
@@ -586,7 +586,7 @@ Partial Public Class mainForm
         windStr = Replace(windStr, ".", ",")
 
         Try
-            If windStr <> "" Then wind = Convert.ToDouble(windStr)
+            If windStr <> "" Then wind = Convert.ToDouble(windStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
             windStatus.Image = MyRENNOVAN.Resources.fehler
             windfehler = 1
@@ -646,7 +646,7 @@ Partial Public Class mainForm
         boenStr = Replace(boenStr, ".", ",")
 
         Try
-            If boenStr <> "" Then boen = Convert.ToDouble(boenStr)
+            If boenStr <> "" Then boen = Convert.ToDouble(boenStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
             boenStatus.Image = MyRENNOVAN.Resources.fehler
             boenfehler = 1
@@ -711,7 +711,7 @@ Partial Public Class mainForm
         regenStr = Replace(regenStr, ".", ",")
 
         Try
-            If regenStr <> "" Then regen = Convert.ToDouble(regenStr)
+            If regenStr <> "" Then regen = Convert.ToDouble(regenStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
             regenstatus.Image = MyRENNOVAN.Resources.fehler
             regenfehler = 1
@@ -760,7 +760,7 @@ Partial Public Class mainForm
         schneeStr = Replace(schneeStr, ".", ",")
 
         Try
-            If schneeStr <> "" Then schnee = Convert.ToDouble(schneeStr)
+            If schneeStr <> "" Then schnee = Convert.ToDouble(schneeStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
             schneestatus.Image = MyRENNOVAN.Resources.fehler
             schneefehler = 1
