@@ -63,6 +63,7 @@ Public Class SettingsTests
         settings.pruefenButton.PerformClick()
         Assert.True(Shows(settings.userStatus, Fehler))
         Assert.Equal("Benutzername oder Passwort Fehler", settings.ToolStripStatusLabel1.Text)
+        Assert.True(settings.ToolStripStatusLabel1.Visible)
         Assert.Equal("", settings.IDTextBox.Text)
         Assert.False(settings.OK.Enabled)
     End Sub
