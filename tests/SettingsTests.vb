@@ -4,11 +4,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub SettingsSavedWithOkComeBackAfterANewStart()
         FirstStart()
-        Forms.mainForm.EinstellungenToolStripMenuItem.PerformClick()
-        Dim settings As Global.MyRENNOVAN.Settingmenu = Forms.Settingmenu
-        settings.UsernameTextBox.Text = Station
-        settings.PasswordTextBox.Text = StationPassword
-        settings.pruefenButton.PerformClick()
+        Dim settings As Global.MyRENNOVAN.Settingmenu = CheckAccount(Station, StationPassword)
         settings.SpracheBox.SelectedIndex = 1
         settings.unitBox.SelectedIndex = 2
         Assert.Equal("°F", Forms.mainForm.TempUnitLabel.Text)
@@ -48,11 +44,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub PruefenFillsTheStationOrRefusesAWrongPassword()
         FirstStart()
-        Forms.mainForm.EinstellungenToolStripMenuItem.PerformClick()
-        Dim settings As Global.MyRENNOVAN.Settingmenu = Forms.Settingmenu
-        settings.UsernameTextBox.Text = Davis
-        settings.PasswordTextBox.Text = DavisPassword
-        settings.pruefenButton.PerformClick()
+        Dim settings As Global.MyRENNOVAN.Settingmenu = CheckAccount(Davis, DavisPassword)
         Assert.Equal("2077", settings.IDTextBox.Text)
         Assert.Equal("Graz", settings.OrtTextBox.Text)
         Assert.Equal("Davis Weather Link", settings.SoftwareTextBox.Text)

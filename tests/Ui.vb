@@ -106,12 +106,17 @@ Friend Module Ui
         End Get
     End Property
 
-    ''' <summary>Extras > Einstellungen, the account checked with "prüfen", then OK.</summary>
-    Public Sub SaveAccount(ByVal user As String, ByVal password As String)
+    ''' <summary>Extras > Einstellungen, with the account checked by "prüfen".</summary>
+    Public Function CheckAccount(ByVal user As String, ByVal password As String) As Global.MyRENNOVAN.Settingmenu
         Forms.mainForm.EinstellungenToolStripMenuItem.PerformClick()
         Forms.Settingmenu.UsernameTextBox.Text = user
         Forms.Settingmenu.PasswordTextBox.Text = password
         Forms.Settingmenu.pruefenButton.PerformClick()
-        Forms.Settingmenu.OK.PerformClick()
+        Return Forms.Settingmenu
+    End Function
+
+    ''' <summary>The account checked in the settings window, then OK.</summary>
+    Public Sub SaveAccount(ByVal user As String, ByVal password As String)
+        CheckAccount(user, password).OK.PerformClick()
     End Sub
 End Module
