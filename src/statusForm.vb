@@ -356,4 +356,8 @@ Public Class statusForm
     Private Sub SchneeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchneeToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/schnee.php?karte=" & Globaltexte.webmap & "&action=zoom&zoom=80&zoomold=80&x=" & Globaltexte.webmapx & "&y=" & Globaltexte.webmapy & "&up=" & Settingmenu.IDTextBox.Text)
     End Sub
+
+    Private Sub UnterstuetzenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnterstuetzenToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/donate.php")
+    End Sub
 End Class

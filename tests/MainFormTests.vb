@@ -14,4 +14,25 @@ Public Class MainFormTests
         Assert.True(Shows(main.tempStatus, Ok))
     End Sub
 
+    <Fact>
+    Public Sub InfoAndStatusShowTheProgramsVersion()
+        FirstStart()
+        Forms.mainForm.UeberToolStripMenuItem.PerformClick()
+        Assert.True(Forms.aboutForm.Visible)
+        Assert.Equal("Version 1.0.0", Forms.aboutForm.VersionLabel.Text)
+        Forms.mainForm.StatusToolStripMenuItem.PerformClick()
+        Assert.Equal("1.0.0", Forms.statusForm.VersionItem.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TrayClickHidesTheShownWindows()
+        FirstStart()
+        Dim main As Global.MyRENNOVAN.mainForm = Forms.mainForm
+        main.StatusToolStripMenuItem.PerformClick()
+        Assert.True(Forms.statusForm.Visible)
+        GetType(NotifyIcon).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.SystrayIcon, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Assert.False(main.Visible)
+        Assert.False(Forms.statusForm.Visible)
+    End Sub
+
 End Class
