@@ -101,6 +101,7 @@ Public Class Settingmenu
                     ' Pipe the stream to a higher level stream reader. 
                     Dim readStream1 = New StreamReader(ReceiveStream)
                     myResult = readStream1.ReadToEnd()
+                    myWebResponse.Close()
                 Catch ex As Exception
                     myResult = ""
                     MsgBox(Fehlertext5)

@@ -310,6 +310,7 @@ Partial Public Class mainForm
                     Dim respStream As Stream = resp.GetResponseStream()
                     Dim sr As StreamReader = New StreamReader(respStream)
                     result = sr.ReadToEnd()
+                    resp.Close()
 
                     statusDL = result
                     statusDL = Replace(statusDL, "<br>", "",,, CompareMethod.Binary)
@@ -398,6 +399,7 @@ Partial Public Class mainForm
                 Dim respStream As Stream = resp.GetResponseStream()
                 Dim sr As StreamReader = New StreamReader(respStream)
                 result = sr.ReadToEnd()
+                resp.Close()
 
                 Statusdata = result
                 Statusdata = Replace(Statusdata, "<br>", "",,, CompareMethod.Binary)

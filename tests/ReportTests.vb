@@ -26,6 +26,13 @@ Public Class ReportTests
         Assert.True(Pump(Function() Not main.ReloadLabel.Visible))
         Assert.False(main.Timer1.Enabled)
         Assert.True(main.ButtonSenden.Enabled)
+
+        ' Each send hands its connection back, so later sends go through as well.
+        For i As Integer = 1 To 2
+            main.ButtonSenden.PerformClick()
+            Assert.EndsWith(": OK", main.ToolStripStatusLabel1.Text)
+            Assert.True(Pump(Function() main.ButtonSenden.Enabled))
+        Next
     End Sub
 
     <Fact>

@@ -12,6 +12,8 @@ Friend Module Ui
     Public Const Davis As String = "davis1", DavisPassword As String = "wetter456"
     Private networkProxy As IWebProxy
     Private networkReports As String
+    ''' <summary>Closes a message box after a second, so that a test meeting one fails and does not hang.</summary>
+    Private WithEvents messageBoxCloser As New Windows.Forms.Timer With {.Interval = 1000, .Enabled = True}
 
     Public ReadOnly Property Forms As Global.MyRENNOVAN.My.MyProject.MyForms
         Get
@@ -43,6 +45,12 @@ Friend Module Ui
             Call New WebClient().DownloadString("http://www.weathernet.example/extern/account.php?val=-;-;")
         End If
         WebRequest.DefaultWebProxy = networkProxy
+    End Sub
+
+    Private Sub CloseMessageBoxes() Handles messageBoxCloser.Tick
+        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+            box.Close()
+        Next
     End Sub
 
     ''' <summary>A first start: no settings stored.</summary>

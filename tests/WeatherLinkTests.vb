@@ -41,6 +41,15 @@ Public Class WeatherLinkTests
         Assert.Equal(String.Join(";", CStr(12.5), "81", CStr(1013.2), CStr(0.4), CStr(10.5), "225", "", "", "", "", "1", "18", "0", "0", "", "", CStr(8.1), "0"),
                      String.Join(";", kept.Skip(5).Take(18)))
         Assert.StartsWith("MyAWEKDL_", kept.Last())
+
+        ' Each upload hands its connection back, so later uploads go through as well.
+        For i As Integer = 1 To 2
+            Assert.True(Pump(Function() Not main.WDuploadbackgroundworker.IsBusy))
+            main.ToolStripStatusLabel1.Text = ""
+            main.WDupload()
+            Assert.True(Pump(Function() main.ToolStripStatusLabel1.Text <> ""))
+            Assert.EndsWith(": OK", main.ToolStripStatusLabel1.Text)
+        Next
     End Sub
 
     <Fact>

@@ -57,28 +57,35 @@ Public Class NetworkServer
             Catch ex As Exception
                 Return
             End Try
-            ThreadPool.QueueUserWorkItem(AddressOf Serve, client)
+            Dim connection As New Thread(AddressOf Serve)
+            connection.IsBackground = True
+            connection.Start(client)
         Loop
     End Sub
 
+    ''' <summary>Answers the requests of one connection, which stays open as a web server keeps it.</summary>
     Private Sub Serve(ByVal state As Object)
         Using client As TcpClient = CType(state, TcpClient)
             Dim stream As NetworkStream = client.GetStream()
             Dim reader As New StreamReader(stream, Encoding.ASCII)
-            Dim requestLine As String = reader.ReadLine()
-            Do While reader.ReadLine() <> ""
-            Loop
-            Dim body As String = Nothing
-            Dim parts() As String = If(requestLine, "").Split(" "c)
-            If parts.Length = 3 Then body = Answer(parts(1))
-            Dim content() As Byte = Encoding.UTF8.GetBytes(If(body, "not found"))
-            ' No Content-Length: the answer ends where the connection closes. Mono hands a
-            ' connection back only then, as the program never closes its responses.
-            Dim head As String = If(body Is Nothing, "HTTP/1.1 404 Not Found", "HTTP/1.1 200 OK") & vbCrLf &
-                "Content-Type: text/html; charset=utf-8" & vbCrLf & "Connection: close" & vbCrLf & vbCrLf
-            Dim headBytes() As Byte = Encoding.ASCII.GetBytes(head)
-            stream.Write(headBytes, 0, headBytes.Length)
-            stream.Write(content, 0, content.Length)
+            Try
+                Dim requestLine As String = reader.ReadLine()
+                Do While requestLine IsNot Nothing
+                    Do While reader.ReadLine() <> ""
+                    Loop
+                    Dim body As String = Nothing
+                    Dim parts() As String = requestLine.Split(" "c)
+                    If parts.Length = 3 Then body = Answer(parts(1))
+                    Dim content() As Byte = Encoding.UTF8.GetBytes(If(body, "not found"))
+                    Dim head As String = If(body Is Nothing, "HTTP/1.1 404 Not Found", "HTTP/1.1 200 OK") & vbCrLf &
+                        "Content-Type: text/html; charset=utf-8" & vbCrLf & "Content-Length: " & content.Length & vbCrLf & vbCrLf
+                    Dim headBytes() As Byte = Encoding.ASCII.GetBytes(head)
+                    stream.Write(headBytes, 0, headBytes.Length)
+                    stream.Write(content, 0, content.Length)
+                    requestLine = reader.ReadLine()
+                Loop
+            Catch ex As IOException
+            End Try
         End Using
     End Sub
 
