@@ -323,7 +323,7 @@ Partial Public Class mainForm
                     statusmeldung = strArray & " " & zeit & " : " & Fehlertext5
                 End Try
 
-                ToolStripStatusLabel1.Text = statusmeldung
+                Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = statusmeldung))
 
 
                 Try

@@ -7,6 +7,8 @@ Public Class statusForm
     Private Delegate Sub DelegationUpgradeLabel(ByVal updatelevel As String)
     'Delegation für Form Instrumentenmenu zur Eraeugung des LinkLabels
     Private Delegate Sub DelegationUpgradeLinkLabel(ByVal updatelinklevel As String)
+    'Delegation für Form Instrumentenmenu zum Setzen der Statusbilder
+    Private Delegate Sub DelegationImage(ByVal bild As PictureBox, ByVal image As Image)
     ' close event 
     Private Sub closeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closeButton.Click
         mainForm.Left = Me.Left
@@ -71,6 +73,15 @@ Public Class statusForm
         UpgradeLabel.Visible = False
     End Sub
 
+    'Delegation zum Setzen eines Statusbilds im Instrumentenmenu (aus dem BGW über Invoke)
+    Private Sub ImageSet(ByVal bild As PictureBox, ByVal image As Image)
+        If bild.InvokeRequired Then
+            bild.Invoke(New DelegationImage(AddressOf ImageSet), bild, image)
+        Else
+            bild.Image = image
+        End If
+    End Sub
+
     'Verbindung zur Homepage herstellen (Auslesen der automatischen Wetterdaten)
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim passwort As String = e.Argument.ToString
@@ -83,7 +94,7 @@ Public Class statusForm
         Catch ex As Exception
 
         End Try
-        VerbindungImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+        ImageSet(VerbindungImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
         Dim wc As New System.Net.WebClient
 
         Try
@@ -105,9 +116,9 @@ Public Class statusForm
             userpassvalue = "?val=" & user & ";" & passwort & ";"
             url = url & userpassvalue
             backvalue = wc.DownloadString(url)
-            VerbindungImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+            ImageSet(VerbindungImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
             firstmark = Mid(backvalue, 1, 1)
-            RennovanTransferImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+            ImageSet(RennovanTransferImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
             If firstmark = "#" Then
                 backvalue = Mid(backvalue, 2)
                 dataarray = Split(backvalue, ";")
@@ -160,9 +171,9 @@ Public Class statusForm
 
                 softwareversioniteml = dataarray(3)
                 If softwareversioniteml = "1" Then
-                    AktivImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(AktivImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                 Else
-                    AktivImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(AktivImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                 End If
                 Dim upgradeversion As Integer = 0
                 statsendcode = dataarray(5)
@@ -176,7 +187,7 @@ Public Class statusForm
                     upgradeversion = 1
                 End If
                 If upgradeversion = 1 Then
-                    VersionImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(VersionImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                     'Delegation zum anzeigen und verbergen des Links starten
                     If Me.InvokeRequired Then
                         Dim d As New DelegationUpgradeLinkLabel(AddressOf UpgradeLinkLabelSet)
@@ -184,7 +195,7 @@ Public Class statusForm
                     End If
 
                 Else
-                    VersionImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(VersionImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                     'Delegation zum anzeigen und verbergen des Labels starten (Upgradehinweis)
                     If Me.InvokeRequired Then
                         Dim d As New DelegationUpgradeLabel(AddressOf UpgradeLabelSet)
@@ -216,62 +227,62 @@ Public Class statusForm
                 '##  Lock werte
                 '##################
                 If dataarray(6) = "1" Then
-                    Admin1Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(Admin1Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                 Else
-                    Admin1Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(Admin1Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                 End If
 
                 If dataarray(7) = "1" Then
-                    Admin2Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(Admin2Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                 Else
-                    Admin2Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(Admin2Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                 End If
 
                 If dataarray(8) = "1" Then
-                    Admin3Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(Admin3Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                 Else
-                    Admin3Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(Admin3Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                 End If
 
                 If dataarray(9) = "1" Then
-                    Admin4Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(Admin4Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                 Else
-                    Admin4Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(Admin4Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                 End If
 
                 If dataarray(10) = "1" Then
-                    Admin5Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(Admin5Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                 Else
-                    Admin5Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(Admin5Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                 End If
 
                 If dataarray(11) = "1" Then
-                    Admin6Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(Admin6Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                 Else
-                    Admin6Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(Admin6Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                 End If
 
                 If dataarray(12) = "1" Then
-                    Admin7Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(Admin7Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                 Else
-                    Admin7Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(Admin7Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                 End If
 
                 If dataarray(13) = "1" Then
-                    Admin8Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(Admin8Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                 Else
-                    Admin8Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(Admin8Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                 End If
 
                 If dataarray(14) = "1" Then
-                    Admin9Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+                    ImageSet(Admin9Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
                 Else
-                    Admin9Image.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+                    ImageSet(Admin9Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
                 End If
 
             End If
         Catch ex As Exception
-            VerbindungImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+            ImageSet(VerbindungImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
         End Try
 
     End Sub

@@ -62,6 +62,8 @@ Friend Module Ui
     ''' <summary>Closes every window as the program ends and shows the main window anew.</summary>
     Public Sub NewStart()
         UseNetwork()
+        ' As under the debugger on Windows: a control touched from another thread throws.
+        Control.CheckForIllegalCrossThreadCalls = True
         Global.MyRENNOVAN.Globaltexte.Timerticker = 0
         Global.MyRENNOVAN.Globaltexte.Timerticker2 = 0
         Forms.mainForm = Nothing
@@ -72,6 +74,8 @@ Friend Module Ui
         Dim shown As Boolean = False
         AddHandler Forms.mainForm.Shown, Sub() shown = True
         Forms.mainForm.Show()
+        ' Mono's tray icon finalizer touches the window from the finalizer thread.
+        GC.SuppressFinalize(Forms.mainForm.SystrayIcon)
         Assert.True(Pump(Function() shown))
     End Sub
 
