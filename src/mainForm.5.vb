@@ -612,11 +612,14 @@ Partial Public Class mainForm
                 windStr = CStr(wind)
 
                 ' A valid wind speed needs a direction. Without one the direction is flagged, so
-                ' the checkFehler call below leaves sending blocked.
+                ' the checkFehler call below leaves sending blocked; a direction already picked is
+                ' checked again.
                 If WindrichtBox.Text = "" Then
                     winddirStatus.Image = MyRENNOVAN.Resources.fehler
                     winddirfehler = 1
                     ButtonSenden.Enabled = False
+                Else
+                    WindrichtBox_SelectedIndexChanged(WindrichtBox, EventArgs.Empty)
                 End If
                 checkFehler()
 
@@ -632,6 +635,8 @@ Partial Public Class mainForm
                 If Boenval.Text = "" And Windval.Text = "" Then
                     WindrichtBox.Text = Nothing
                     winddirStatus.Image = Nothing
+                    winddirfehler = 0
+                    checkFehler()
                 End If
             End If
         End If
@@ -673,6 +678,8 @@ Partial Public Class mainForm
                     winddirStatus.Image = MyRENNOVAN.Resources.fehler
                     winddirfehler = 1
                     ButtonSenden.Enabled = False
+                Else
+                    WindrichtBox_SelectedIndexChanged(WindrichtBox, EventArgs.Empty)
                 End If
                 checkFehler()
             End If
@@ -685,6 +692,8 @@ Partial Public Class mainForm
                 If Boenval.Text = "" And Windval.Text = "" Then
                     WindrichtBox.Text = Nothing
                     winddirStatus.Image = Nothing
+                    winddirfehler = 0
+                    checkFehler()
                 End If
             End If
         End If

@@ -97,6 +97,21 @@ Public Class ReportTests
         main.WindrichtBox.SelectedIndex = 2
         Assert.True(main.ButtonSenden.Enabled)
 
+        ' Emptied again, wind or gust takes its flagged direction along; a corrected wind speed
+        ' accepts the direction picked while it was wrong.
+        For Each box In {main.Windval, main.Boenval}
+            Enter(box, "")
+            Enter(box, "10")
+            Assert.False(main.ButtonSenden.Enabled)
+            Enter(box, "")
+            Assert.True(main.ButtonSenden.Enabled, box.Name)
+        Next
+        Enter(main.Windval, "300")
+        main.WindrichtBox.SelectedIndex = 2
+        Enter(main.Windval, "10")
+        Assert.True(Shows(main.winddirStatus, Ok))
+        Assert.True(main.ButtonSenden.Enabled)
+
         Raise(main.Picture22, "OnClick")
         Assert.True(main.warnTextBox.Visible)
         Assert.False(main.ButtonSenden.Enabled)
