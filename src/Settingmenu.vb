@@ -88,7 +88,7 @@ Public Class Settingmenu
             Try
                 ans = " "
                 url = "http://www.weatherportal.example/extern/account.php"
-                url += "?val=" + UsernameTextBox.Text + ";" + mainForm.MD5StringHash(PasswordTextBox.Text) + ";"
+                url += "?val=" + WebUtility.UrlEncode(UsernameTextBox.Text) + ";" + mainForm.MD5StringHash(PasswordTextBox.Text) + ";"
                 Dim myWebRequest As WebRequest
                 ' Create a 'WebRequest' object with the specified url. 
                 Try

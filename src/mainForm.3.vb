@@ -294,7 +294,7 @@ Partial Public Class mainForm
                 'Stringbildung für Versand im abgesicherten Mode
 
                 str1array = "http://www.wetterportal.example/extern/eingabe_pruefung.php"
-                str2array = "?val=" & CStr(user) & ";" & CStr(passhash) & ";" & CStr(strArray) & ";" & CStr(zeit) & ";" & CStr(WDtemp) & ";" & CStr(WDhum) & ";" & CStr(WDbaro) & ";" & CStr(WDregen) & ";" & CStr(WDwindgesch) & ";" & CStr(WDwindricht) & ";;;;;"
+                str2array = "?val=" & WebUtility.UrlEncode(user) & ";" & CStr(passhash) & ";" & CStr(strArray) & ";" & CStr(zeit) & ";" & CStr(WDtemp) & ";" & CStr(WDhum) & ";" & CStr(WDbaro) & ";" & CStr(WDregen) & ";" & CStr(WDwindgesch) & ";" & CStr(WDwindricht) & ";;;;;"
                 str2array = str2array & CStr(WDtendenz) & ";" & CStr(WDboen) & ";" & CStr(WDsolar) & ";" & CStr(WDuv) & ";;;" & CStr(WDsoiltemp) & ";" & CStr(WDrainrate) & ";MyAWEKDL_" & CStr(ProgVersion)
                 str1array = str1array & str2array
 
@@ -384,9 +384,9 @@ Partial Public Class mainForm
 
 
             str1array = "http://www.wetterportal.example/extern/eingabe_pruefung.php"
-            str2array = "?val=" & CStr(Settingmenu.UsernameTextBox.Text) & ";" & CStr(MD5StringHash(Settingmenu.PasswordTextBox.Text)) & ";" & CStr(strArray) & ";" & CStr(Zeit) & ";" & CStr(tempStr) & ";" & CStr(humStr) & ";"
+            str2array = "?val=" & WebUtility.UrlEncode(Settingmenu.UsernameTextBox.Text) & ";" & CStr(MD5StringHash(Settingmenu.PasswordTextBox.Text)) & ";" & CStr(strArray) & ";" & CStr(Zeit) & ";" & CStr(tempStr) & ";" & CStr(humStr) & ";"
             str2array = str2array & CStr(baroStr) & ";" & CStr(regenStr) & ";" & CStr(windStr) & ";"
-            str2array = str2array & CStr(winddirStr) & ";" & CStr(condStr) & ";" & CStr(warntext) & ";" & CStr(schneeStr) & ";" & ";" & ";" & CStr(boenStr) & ";;;;;;;MyRENNOVAN_" & CStr(ProgVersion)
+            str2array = str2array & CStr(winddirStr) & ";" & CStr(condStr) & ";" & WebUtility.UrlEncode(warntext) & ";" & CStr(schneeStr) & ";" & ";" & ";" & CStr(boenStr) & ";;;;;;;MyRENNOVAN_" & CStr(ProgVersion)
             str1array = str1array & str2array
             Dim Statusdata As String
 

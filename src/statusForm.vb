@@ -113,7 +113,7 @@ Public Class statusForm
             Dim statsendcode As String
 
             url = "http://www.weathernet.example/extern/myawekas.php"
-            userpassvalue = "?val=" & user & ";" & passwort & ";"
+            userpassvalue = "?val=" & System.Net.WebUtility.UrlEncode(user) & ";" & passwort & ";"
             url = url & userpassvalue
             backvalue = wc.DownloadString(url)
             ImageSet(VerbindungImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)

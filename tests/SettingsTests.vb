@@ -58,6 +58,9 @@ Public Class SettingsTests
         Assert.True(settings.ToolStripStatusLabel1.Visible)
         Assert.Equal("", settings.IDTextBox.Text)
         Assert.False(settings.OK.Enabled)
+
+        CheckAccount("hof&see", "see789")
+        Assert.Equal("3011", settings.IDTextBox.Text)
     End Sub
 
 End Class

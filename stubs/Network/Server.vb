@@ -97,7 +97,7 @@ Public Class NetworkServer
         Dim address As New Uri(New Uri("http://localhost/"), target)
         Dim query As String = address.Query
         If Not query.StartsWith("?val=") Then Return Nothing
-        Dim val As String = Uri.UnescapeDataString(query.Substring(5))
+        Dim val As String = Uri.UnescapeDataString(query.Substring(5).Split("&"c)(0).Replace("+", " "))
         Dim fields() As String = val.Split(";"c)
         Dim account() As String = If(fields.Length > 1, FindAccount(fields(0), fields(1)), Nothing)
 
