@@ -306,7 +306,7 @@ Partial Public Class mainForm
             Settingmenu.SpracheLabel.Text = "Langue"
             Settingmenu.EinheitLabel.Text = "Unité"
             Settingmenu.StationLabel.Text = "Lieu"
-            Settingmenu.Cancel.Text = "Changer"
+            Settingmenu.Cancel.Text = "Annuler"
 
             Settingmenu.aenderLinkLabel.Text = "Changer vos paramètres d’RENNOVAN"
 
@@ -441,7 +441,7 @@ Partial Public Class mainForm
             Fehlertext1 = "gebruikersnaam of passwoord fout"
             Fehlertext2 = "ontcijfering niet succesvol !"
             Fehlertext3 = "fout bij inlezen van de instellingsdata"
-            Fehlertext4 = "ontcijfering niet succesvol!"
+            Fehlertext4 = "versleuteling niet succesvol!"
             Fehlertext5 = "Mislukt om verbinding te maken RENNOVAN"
 
             wetter = {"", "onbewolkt", "licht bewolkt", "wisselend bewolkt", "bewolkt", "zwaar bewolkt", "bedekt", "mist", "regenbuien", "zware regenbuien", "lichte regen", "regen", "zware regenval", "lichte sneeuwval", "sneeuwval", "lichte sneeuwbuien", "sneeuwbuien", "natte sneeuw", "hagel", "onweer", "storm", "ijzel", "waarschuwing", "motregen", "zware sneeuwval", "zware sneeuwbuien"}

@@ -5,6 +5,9 @@ Public Class SettingsTests
     Public Sub SettingsSavedWithOkComeBackAfterANewStart()
         FirstStart()
         Dim settings As Global.MyRENNOVAN.Settingmenu = CheckAccount(Station, StationPassword)
+        settings.SpracheBox.SelectedIndex = 2
+        Raise(settings.SpracheBox, "OnLeave")
+        Assert.Equal("Annuler", settings.Cancel.Text)
         settings.SpracheBox.SelectedIndex = 1
         settings.unitBox.SelectedIndex = 2
         Assert.Equal("°F", Forms.mainForm.TempUnitLabel.Text)
