@@ -18,12 +18,12 @@ Public Class Settingmenu
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "manu", ismanual)
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "ort", OrtTextBox.Text)
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "stationID", IDTextBox.Text)
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "map", webmap)
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "mapx", webmapx)
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "mapy", webmapy)
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "map", If(webmap, ""))
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "mapx", If(webmapx, ""))
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "mapy", If(webmapy, ""))
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "wdpfad", WDpfadBox.Text)
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "wdaktiv", WDenableCheckBox.Checked)
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "wdinterval", WDuploadintervalComboBox.SelectedItem)
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "wdinterval", If(WDuploadintervalComboBox.SelectedItem, ""))
         Catch ex As Exception
 
         End Try

@@ -226,7 +226,9 @@ Partial Public Class mainForm
                 End If
 
             Catch ex As Exception
-
+                Settingmenu.WDenableCheckBox.Enabled = False
+                Settingmenu.WDenableCheckBox.Checked = False
+                wdstatus = False
             End Try
 
         Else

@@ -181,8 +181,8 @@ Public Class statusForm
                 Dim homepageversion As Integer = 0
                 Dim actuallyversion As Integer = 0
                 productversionarray = Split(Application.ProductVersion, ".")
-                homepageversion = CInt(softwareversionstrings(0)) * 100 + CInt(softwareversionstrings(1)) * 10 + CInt(softwareversionstrings(2))
-                actuallyversion = CInt(productversionarray(0)) * 100 + CInt(productversionarray(1)) * 10 + CInt(productversionarray(2))
+                homepageversion = CInt(softwareversionstrings(0)) * 1000000 + CInt(softwareversionstrings(1)) * 1000 + CInt(softwareversionstrings(2))
+                actuallyversion = CInt(productversionarray(0)) * 1000000 + CInt(productversionarray(1)) * 1000 + CInt(productversionarray(2))
                 If homepageversion > actuallyversion Then
                     upgradeversion = 1
                 End If
@@ -213,7 +213,7 @@ Public Class statusForm
                 Dim datetoday As Date = Date.Now
                 Dim timeCorrect As TimeSpan = timeZoneInfo.GetUtcOffset(datetoday)
                 referenzdate = referenzdate.AddSeconds(lastuploadinteger)
-                referenzdate = referenzdate.Add(timeCorrect)
+                referenzdate = referenzdate.ToLocalTime()
                 autoupdatetimestring = "  " & FormatDateTime(referenzdate, DateFormat.ShortDate) & " - " & FormatDateTime(referenzdate, DateFormat.LongTime)
                 autoupdatetimestring = autoupdatetimestring.ToString
                 If Me.InvokeRequired Then
@@ -284,6 +284,7 @@ Public Class statusForm
         Catch ex As Exception
             ImageSet(VerbindungImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
         End Try
+        wc.Dispose()
 
     End Sub
     ' upgradelinkklicked event
