@@ -209,9 +209,6 @@ Public Class statusForm
                 Dim referenzdate As Date = CDate("01.01.1970 00:00:00")
                 lastuploadinteger = CInt(dataarray(4))
                 autoupdatetimestring = ""
-                Dim timeZoneInfo As TimeZone = TimeZone.CurrentTimeZone
-                Dim datetoday As Date = Date.Now
-                Dim timeCorrect As TimeSpan = timeZoneInfo.GetUtcOffset(datetoday)
                 referenzdate = referenzdate.AddSeconds(lastuploadinteger)
                 referenzdate = referenzdate.ToLocalTime()
                 autoupdatetimestring = "  " & FormatDateTime(referenzdate, DateFormat.ShortDate) & " - " & FormatDateTime(referenzdate, DateFormat.LongTime)
