@@ -429,7 +429,7 @@ Partial Class Settingmenu
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.BackgroundImage = Global.MyRENNOVAN.MyRENNOVAN.Resources.myawekasbg3
+        Me.BackgroundImage = Global.MyRENNOVAN.My.Resources.Resources.myawekasbg3
         Me.CancelButton = Me.Cancel
         Me.ClientSize = New System.Drawing.Size(379, 605)
         Me.ControlBox = False

@@ -110,7 +110,7 @@ Public Class Settingmenu
                 authentif = Mid(myResult, 1, 1)
                 If authentif = "?" Then 'User nicht anerkannt
 
-                    userStatus.Image = MyRENNOVAN.Resources.fehler
+                    userStatus.Image = My.Resources.fehler
                     ToolStripStatusLabel1.Text = Fehlertext1
                     IDTextBox.Text = ""
                     OrtTextBox.Text = ""
@@ -119,7 +119,7 @@ Public Class Settingmenu
                 End If
 
                 If authentif = "#" Then 'User okay
-                    userStatus.Image = MyRENNOVAN.Resources.ok
+                    userStatus.Image = My.Resources.ok
                     ToolStripStatusLabel1.Text = ""
 
                     myResult = Mid(myResult, 2)

@@ -609,7 +609,7 @@ Partial Class mainForm
         'PictureBox1
         '
         Me.PictureBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(139, Byte), Integer))
-        Me.PictureBox1.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.awekaslogoavantar
+        Me.PictureBox1.Image = Global.MyRENNOVAN.My.Resources.Resources.awekaslogoavantar
         Me.PictureBox1.Location = New System.Drawing.Point(312, 12)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(50, 54)
@@ -701,7 +701,7 @@ Partial Class mainForm
         'Picture19
         '
         Me.Picture19.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture19.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image19
+        Me.Picture19.Image = Global.MyRENNOVAN.My.Resources.Resources.image19
         Me.Picture19.Location = New System.Drawing.Point(318, 120)
         Me.Picture19.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture19.Name = "Picture19"
@@ -713,7 +713,7 @@ Partial Class mainForm
         'Picture22
         '
         Me.Picture22.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture22.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image22
+        Me.Picture22.Image = Global.MyRENNOVAN.My.Resources.Resources.image22
         Me.Picture22.Location = New System.Drawing.Point(17, 208)
         Me.Picture22.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture22.Name = "Picture22"
@@ -725,7 +725,7 @@ Partial Class mainForm
         'Picture17
         '
         Me.Picture17.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture17.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image17
+        Me.Picture17.Image = Global.MyRENNOVAN.My.Resources.Resources.image17
         Me.Picture17.Location = New System.Drawing.Point(275, 120)
         Me.Picture17.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture17.Name = "Picture17"
@@ -737,7 +737,7 @@ Partial Class mainForm
         'Picture15
         '
         Me.Picture15.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture15.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image15
+        Me.Picture15.Image = Global.MyRENNOVAN.My.Resources.Resources.image15
         Me.Picture15.Location = New System.Drawing.Point(17, 164)
         Me.Picture15.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture15.Name = "Picture15"
@@ -749,7 +749,7 @@ Partial Class mainForm
         'Picture16
         '
         Me.Picture16.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture16.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image16
+        Me.Picture16.Image = Global.MyRENNOVAN.My.Resources.Resources.image16
         Me.Picture16.Location = New System.Drawing.Point(60, 164)
         Me.Picture16.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture16.Name = "Picture16"
@@ -761,7 +761,7 @@ Partial Class mainForm
         'Picture25
         '
         Me.Picture25.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture25.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image25
+        Me.Picture25.Image = Global.MyRENNOVAN.My.Resources.Resources.image25
         Me.Picture25.Location = New System.Drawing.Point(103, 164)
         Me.Picture25.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture25.Name = "Picture25"
@@ -773,7 +773,7 @@ Partial Class mainForm
         'Picture13
         '
         Me.Picture13.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture13.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image13
+        Me.Picture13.Image = Global.MyRENNOVAN.My.Resources.Resources.image13
         Me.Picture13.Location = New System.Drawing.Point(146, 164)
         Me.Picture13.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture13.Name = "Picture13"
@@ -785,7 +785,7 @@ Partial Class mainForm
         'Picture14
         '
         Me.Picture14.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture14.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image14
+        Me.Picture14.Image = Global.MyRENNOVAN.My.Resources.Resources.image14
         Me.Picture14.Location = New System.Drawing.Point(189, 164)
         Me.Picture14.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture14.Name = "Picture14"
@@ -797,7 +797,7 @@ Partial Class mainForm
         'Picture24
         '
         Me.Picture24.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture24.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image24
+        Me.Picture24.Image = Global.MyRENNOVAN.My.Resources.Resources.image24
         Me.Picture24.Location = New System.Drawing.Point(232, 164)
         Me.Picture24.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture24.Name = "Picture24"
@@ -809,7 +809,7 @@ Partial Class mainForm
         'Picture18
         '
         Me.Picture18.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture18.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image18
+        Me.Picture18.Image = Global.MyRENNOVAN.My.Resources.Resources.image18
         Me.Picture18.Location = New System.Drawing.Point(275, 164)
         Me.Picture18.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture18.Name = "Picture18"
@@ -821,7 +821,7 @@ Partial Class mainForm
         'Picture20
         '
         Me.Picture20.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture20.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image20
+        Me.Picture20.Image = Global.MyRENNOVAN.My.Resources.Resources.image20
         Me.Picture20.Location = New System.Drawing.Point(318, 76)
         Me.Picture20.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture20.Name = "Picture20"
@@ -833,7 +833,7 @@ Partial Class mainForm
         'Picture3
         '
         Me.Picture3.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture3.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image3
+        Me.Picture3.Image = Global.MyRENNOVAN.My.Resources.Resources.image3
         Me.Picture3.Location = New System.Drawing.Point(103, 76)
         Me.Picture3.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture3.Name = "Picture3"
@@ -845,7 +845,7 @@ Partial Class mainForm
         'Picture4
         '
         Me.Picture4.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture4.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image4
+        Me.Picture4.Image = Global.MyRENNOVAN.My.Resources.Resources.image4
         Me.Picture4.Location = New System.Drawing.Point(146, 76)
         Me.Picture4.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture4.Name = "Picture4"
@@ -857,7 +857,7 @@ Partial Class mainForm
         'Picture5
         '
         Me.Picture5.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture5.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image5
+        Me.Picture5.Image = Global.MyRENNOVAN.My.Resources.Resources.image5
         Me.Picture5.Location = New System.Drawing.Point(189, 76)
         Me.Picture5.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture5.Name = "Picture5"
@@ -869,7 +869,7 @@ Partial Class mainForm
         'Picture6
         '
         Me.Picture6.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture6.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image6
+        Me.Picture6.Image = Global.MyRENNOVAN.My.Resources.Resources.image6
         Me.Picture6.Location = New System.Drawing.Point(232, 76)
         Me.Picture6.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture6.Name = "Picture6"
@@ -881,7 +881,7 @@ Partial Class mainForm
         'Picture7
         '
         Me.Picture7.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture7.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image7
+        Me.Picture7.Image = Global.MyRENNOVAN.My.Resources.Resources.image7
         Me.Picture7.Location = New System.Drawing.Point(275, 76)
         Me.Picture7.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture7.Name = "Picture7"
@@ -893,7 +893,7 @@ Partial Class mainForm
         'Picture10
         '
         Me.Picture10.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture10.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image10
+        Me.Picture10.Image = Global.MyRENNOVAN.My.Resources.Resources.image10
         Me.Picture10.Location = New System.Drawing.Point(103, 120)
         Me.Picture10.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture10.Name = "Picture10"
@@ -905,7 +905,7 @@ Partial Class mainForm
         'Picture11
         '
         Me.Picture11.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture11.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image11
+        Me.Picture11.Image = Global.MyRENNOVAN.My.Resources.Resources.image11
         Me.Picture11.Location = New System.Drawing.Point(146, 120)
         Me.Picture11.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture11.Name = "Picture11"
@@ -917,7 +917,7 @@ Partial Class mainForm
         'Picture12
         '
         Me.Picture12.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture12.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image12
+        Me.Picture12.Image = Global.MyRENNOVAN.My.Resources.Resources.image12
         Me.Picture12.Location = New System.Drawing.Point(189, 120)
         Me.Picture12.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture12.Name = "Picture12"
@@ -929,7 +929,7 @@ Partial Class mainForm
         'Picture9
         '
         Me.Picture9.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture9.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image9
+        Me.Picture9.Image = Global.MyRENNOVAN.My.Resources.Resources.image9
         Me.Picture9.Location = New System.Drawing.Point(60, 120)
         Me.Picture9.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture9.Name = "Picture9"
@@ -941,7 +941,7 @@ Partial Class mainForm
         'Picture8
         '
         Me.Picture8.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture8.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image8
+        Me.Picture8.Image = Global.MyRENNOVAN.My.Resources.Resources.image8
         Me.Picture8.Location = New System.Drawing.Point(17, 120)
         Me.Picture8.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture8.Name = "Picture8"
@@ -953,7 +953,7 @@ Partial Class mainForm
         'Picture21
         '
         Me.Picture21.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture21.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image21
+        Me.Picture21.Image = Global.MyRENNOVAN.My.Resources.Resources.image21
         Me.Picture21.Location = New System.Drawing.Point(318, 164)
         Me.Picture21.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture21.Name = "Picture21"
@@ -965,7 +965,7 @@ Partial Class mainForm
         'Picture23
         '
         Me.Picture23.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture23.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image23
+        Me.Picture23.Image = Global.MyRENNOVAN.My.Resources.Resources.image23
         Me.Picture23.Location = New System.Drawing.Point(232, 120)
         Me.Picture23.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture23.Name = "Picture23"
@@ -977,7 +977,7 @@ Partial Class mainForm
         'Picture2
         '
         Me.Picture2.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture2.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image2
+        Me.Picture2.Image = Global.MyRENNOVAN.My.Resources.Resources.image2
         Me.Picture2.Location = New System.Drawing.Point(60, 76)
         Me.Picture2.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture2.Name = "Picture2"
@@ -989,7 +989,7 @@ Partial Class mainForm
         'Picture1
         '
         Me.Picture1.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.Picture1.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.image1
+        Me.Picture1.Image = Global.MyRENNOVAN.My.Resources.Resources.image1
         Me.Picture1.Location = New System.Drawing.Point(17, 76)
         Me.Picture1.Margin = New System.Windows.Forms.Padding(0)
         Me.Picture1.Name = "Picture1"
@@ -1017,7 +1017,7 @@ Partial Class mainForm
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(199, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(239, Byte), Integer))
-        Me.BackgroundImage = Global.MyRENNOVAN.MyRENNOVAN.Resources.myawekasbg3
+        Me.BackgroundImage = Global.MyRENNOVAN.My.Resources.Resources.myawekasbg3
         Me.ClientSize = New System.Drawing.Size(379, 579)
         Me.Controls.Add(Me.Windrichtvalue)
         Me.Controls.Add(Me.PictureBox1)

@@ -382,7 +382,7 @@ Partial Public Class mainForm
                 warnStatus.Visible = True
 
                 If warnTextBox.Text = "" Then
-                    warnStatus.Image = MyRENNOVAN.Resources.fehler
+                    warnStatus.Image = My.Resources.fehler
                     warnfehler = 1
                     ButtonSenden.Enabled = False
                 End If
@@ -451,7 +451,7 @@ Partial Public Class mainForm
         Catch
             ' Any exception from parsing counts as an invalid entry. The method exits before the
             ' range check and leaves the previous temp value in place.
-            tempStatus.Image = MyRENNOVAN.Resources.fehler
+            tempStatus.Image = My.Resources.fehler
             tempfehler = 1
             tempStr = ""
             ButtonSenden.Enabled = False
@@ -464,12 +464,12 @@ Partial Public Class mainForm
 
         If (tempStr <> "") Then
             If temp < -40 Or temp > 40 Then
-                tempStatus.Image = MyRENNOVAN.Resources.fehler
+                tempStatus.Image = My.Resources.fehler
                 tempfehler = 1
                 tempStr = ""
                 ButtonSenden.Enabled = False
             Else
-                tempStatus.Image = MyRENNOVAN.Resources.ok
+                tempStatus.Image = My.Resources.ok
                 tempfehler = 0
                 ' After the check tempStr holds the metric value as text, or is empty when the
                 ' entry is invalid or missing.
@@ -502,7 +502,7 @@ Partial Public Class mainForm
             ' flagged. Values outside the Int16 range fail the same way.
             If humStr <> "" Then hum = Convert.ToInt16(humStr)
         Catch
-            humStatus.Image = MyRENNOVAN.Resources.fehler
+            humStatus.Image = My.Resources.fehler
             humfehler = 1
             humStr = ""
             ButtonSenden.Enabled = False
@@ -511,12 +511,12 @@ Partial Public Class mainForm
 
         If (humStr <> "") Then
             If hum < 0 Or hum > 100 Then
-                humStatus.Image = MyRENNOVAN.Resources.fehler
+                humStatus.Image = My.Resources.fehler
                 humfehler = 1
                 humStr = ""
                 ButtonSenden.Enabled = False
             Else
-                humStatus.Image = MyRENNOVAN.Resources.ok
+                humStatus.Image = My.Resources.ok
                 humfehler = 0
                 humStr = CStr(hum)
                 checkFehler()
@@ -543,7 +543,7 @@ Partial Public Class mainForm
         Try
             If baroStr <> "" Then baro = Convert.ToDouble(baroStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
-            baroStatus.Image = MyRENNOVAN.Resources.fehler
+            baroStatus.Image = My.Resources.fehler
             barofehler = 1
             baroStr = ""
             ButtonSenden.Enabled = False
@@ -556,12 +556,12 @@ Partial Public Class mainForm
 
         If (baroStr <> "") Then
             If baro < 800 Or baro > 1100 Then
-                baroStatus.Image = MyRENNOVAN.Resources.fehler
+                baroStatus.Image = My.Resources.fehler
                 barofehler = 1
                 baroStr = ""
                 ButtonSenden.Enabled = False
             Else
-                baroStatus.Image = MyRENNOVAN.Resources.ok
+                baroStatus.Image = My.Resources.ok
                 barofehler = 0
                 baroStr = CStr(baro)
                 checkFehler()
@@ -588,7 +588,7 @@ Partial Public Class mainForm
         Try
             If windStr <> "" Then wind = Convert.ToDouble(windStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
-            windStatus.Image = MyRENNOVAN.Resources.fehler
+            windStatus.Image = My.Resources.fehler
             windfehler = 1
             windStr = ""
             ButtonSenden.Enabled = False
@@ -602,12 +602,12 @@ Partial Public Class mainForm
 
         If (windStr <> "") Then
             If wind < 0 Or wind > 250 Then
-                windStatus.Image = MyRENNOVAN.Resources.fehler
+                windStatus.Image = My.Resources.fehler
                 windfehler = 1
                 windStr = ""
                 ButtonSenden.Enabled = False
             Else
-                windStatus.Image = MyRENNOVAN.Resources.ok
+                windStatus.Image = My.Resources.ok
                 windfehler = 0
                 windStr = CStr(wind)
 
@@ -615,7 +615,7 @@ Partial Public Class mainForm
                 ' the checkFehler call below leaves sending blocked; a direction already picked is
                 ' checked again.
                 If WindrichtBox.Text = "" Then
-                    winddirStatus.Image = MyRENNOVAN.Resources.fehler
+                    winddirStatus.Image = My.Resources.fehler
                     winddirfehler = 1
                     ButtonSenden.Enabled = False
                 Else
@@ -653,7 +653,7 @@ Partial Public Class mainForm
         Try
             If boenStr <> "" Then boen = Convert.ToDouble(boenStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
-            boenStatus.Image = MyRENNOVAN.Resources.fehler
+            boenStatus.Image = My.Resources.fehler
             boenfehler = 1
             boenStr = ""
             ButtonSenden.Enabled = False
@@ -666,16 +666,16 @@ Partial Public Class mainForm
 
         If (boenStr <> "") Then
             If boen < 0 Or boen > 250 Then
-                boenStatus.Image = MyRENNOVAN.Resources.fehler
+                boenStatus.Image = My.Resources.fehler
                 boenfehler = 1
                 boenStr = ""
                 ButtonSenden.Enabled = False
             Else
-                boenStatus.Image = MyRENNOVAN.Resources.ok
+                boenStatus.Image = My.Resources.ok
                 boenfehler = 0
                 boenStr = CStr(boen)
                 If WindrichtBox.Text = "" Then
-                    winddirStatus.Image = MyRENNOVAN.Resources.fehler
+                    winddirStatus.Image = My.Resources.fehler
                     winddirfehler = 1
                     ButtonSenden.Enabled = False
                 Else
@@ -702,11 +702,11 @@ Partial Public Class mainForm
         ' The direction is accepted only while wind and gust both have no error; otherwise it is
         ' flagged. checkFehler is called only on success.
         If boenfehler = 0 And windfehler = 0 And WindrichtBox.Text <> "" Then
-            winddirStatus.Image = MyRENNOVAN.Resources.ok
+            winddirStatus.Image = My.Resources.ok
             winddirfehler = 0
             checkFehler()
         Else
-            winddirStatus.Image = MyRENNOVAN.Resources.fehler
+            winddirStatus.Image = My.Resources.fehler
             winddirfehler = 1
         End If
     End Sub
@@ -722,7 +722,7 @@ Partial Public Class mainForm
         Try
             If regenStr <> "" Then regen = Convert.ToDouble(regenStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
-            regenstatus.Image = MyRENNOVAN.Resources.fehler
+            regenstatus.Image = My.Resources.fehler
             regenfehler = 1
             regenStr = ""
             ButtonSenden.Enabled = False
@@ -735,12 +735,12 @@ Partial Public Class mainForm
 
         If (regenStr <> "") Then
             If regen < 0 Or regen > 200 Then
-                regenstatus.Image = MyRENNOVAN.Resources.fehler
+                regenstatus.Image = My.Resources.fehler
                 regenfehler = 1
                 regenStr = ""
                 ButtonSenden.Enabled = False
             Else
-                regenstatus.Image = MyRENNOVAN.Resources.ok
+                regenstatus.Image = My.Resources.ok
                 regenfehler = 0
                 regenStr = CStr(regen)
                 checkFehler()
@@ -771,7 +771,7 @@ Partial Public Class mainForm
         Try
             If schneeStr <> "" Then schnee = Convert.ToDouble(schneeStr, Globalization.CultureInfo.GetCultureInfo("de-DE"))
         Catch
-            schneestatus.Image = MyRENNOVAN.Resources.fehler
+            schneestatus.Image = My.Resources.fehler
             schneefehler = 1
             schneeStr = ""
             ButtonSenden.Enabled = False
@@ -784,12 +784,12 @@ Partial Public Class mainForm
 
         If (schneeStr <> "") Then
             If schnee < 0 Or schnee > 8000 Then
-                schneestatus.Image = MyRENNOVAN.Resources.fehler
+                schneestatus.Image = My.Resources.fehler
                 schneefehler = 1
                 schneeStr = ""
                 ButtonSenden.Enabled = False
             Else
-                schneestatus.Image = MyRENNOVAN.Resources.ok
+                schneestatus.Image = My.Resources.ok
                 schneefehler = 0
                 schneeStr = CStr(schnee)
                 checkFehler()
@@ -811,12 +811,12 @@ Partial Public Class mainForm
     Private Sub warnTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles warnTextBox.Leave
         If warnTextBox.Text <> "" Then
             warnfehler = 0
-            warnStatus.Image = MyRENNOVAN.Resources.ok
+            warnStatus.Image = My.Resources.ok
             checkFehler()
         Else
             ButtonSenden.Enabled = False
             warnfehler = 1
-            warnStatus.Image = MyRENNOVAN.Resources.fehler
+            warnStatus.Image = My.Resources.fehler
         End If
     End Sub
     ''' <summary>

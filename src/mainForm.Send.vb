@@ -16,7 +16,7 @@ Partial Public Class mainForm
         Dim pfad As String = Settingmenu.WDpfadBox.Text
         If My.Computer.FileSystem.FileExists(pfad) Then
 
-            Settingmenu.WDuploadstatusPic.Image = MyRENNOVAN.Resources.fehler ' Bild ändern --> FEhler
+            Settingmenu.WDuploadstatusPic.Image = My.Resources.fehler ' Bild ändern --> FEhler
 
             Try
                 Dim Inhalt As String = My.Computer.FileSystem.ReadAllText(pfad, System.Text.Encoding.Default)
@@ -204,12 +204,12 @@ Partial Public Class mainForm
                     str = Trim(Replace(arrStr(30), "<br>", "",,, CompareMethod.Binary))
                     Dim Vergleichstext2 As String = "Template_"
                     If str.Substring(1, 9) = Vergleichstext2 Then
-                        Settingmenu.WDuploadstatusPic.Image = MyRENNOVAN.Resources.ok    ' Bild ändern --> Ok
+                        Settingmenu.WDuploadstatusPic.Image = My.Resources.ok    ' Bild ändern --> Ok
                         Settingmenu.WDenableCheckBox.Enabled = True
                         wdstatus = True
                         WDanzeigenupdate()
                     Else
-                        Settingmenu.WDuploadstatusPic.Image = MyRENNOVAN.Resources.fehler    ' Bild ändern --> FEhler
+                        Settingmenu.WDuploadstatusPic.Image = My.Resources.fehler    ' Bild ändern --> FEhler
                         Settingmenu.WDenableCheckBox.Enabled = False
                         Settingmenu.WDenableCheckBox.Checked = False
                         wdstatus = False
@@ -219,7 +219,7 @@ Partial Public Class mainForm
                 Else
                     'Datei angepasst?? Nicht vorhanden!!
 
-                    Settingmenu.WDuploadstatusPic.Image = MyRENNOVAN.Resources.fehler    ' Bild ändern --> FEhler
+                    Settingmenu.WDuploadstatusPic.Image = My.Resources.fehler    ' Bild ändern --> FEhler
                     Settingmenu.WDenableCheckBox.Enabled = False
                     Settingmenu.WDenableCheckBox.Checked = False
                     wdstatus = False
@@ -233,7 +233,7 @@ Partial Public Class mainForm
 
         Else
 
-            Settingmenu.WDuploadstatusPic.Image = MyRENNOVAN.Resources.fehler    ' Bild ändern --> FEhler
+            Settingmenu.WDuploadstatusPic.Image = My.Resources.fehler    ' Bild ändern --> FEhler
             Settingmenu.WDenableCheckBox.Checked = False
             Settingmenu.WDenableCheckBox.Enabled = False
             wdstatus = False

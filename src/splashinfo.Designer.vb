@@ -32,7 +32,7 @@ Partial Class splashinfo
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.awekaslogoavantar
+        Me.PictureBox1.Image = Global.MyRENNOVAN.My.Resources.Resources.awekaslogoavantar
         Me.PictureBox1.Location = New System.Drawing.Point(191, 4)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(50, 54)

@@ -620,7 +620,7 @@ Partial Class statusForm
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.awekaslogoavantar
+        Me.PictureBox1.Image = Global.MyRENNOVAN.My.Resources.Resources.awekaslogoavantar
         Me.PictureBox1.Location = New System.Drawing.Point(312, 12)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(50, 54)

@@ -38,9 +38,9 @@ Public Class statusForm
 
         End Try
         If statustext = "OK" Then
-            MyawekasTransferImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+            MyawekasTransferImage.Image = My.Resources.ok
         Else
-            MyawekasTransferImage.Image = Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+            MyawekasTransferImage.Image = My.Resources.fehler
         End If
         'MD5-Hash des Kennworts berechnen (Passwort wird auf der Homepage als MD5-Hash gespeichert)
         passwort = mainForm.MD5StringHash(Settingmenu.PasswordTextBox.Text)
@@ -94,7 +94,7 @@ Public Class statusForm
         Catch ex As Exception
 
         End Try
-        ImageSet(VerbindungImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+        ImageSet(VerbindungImage, My.Resources.fehler)
         Dim wc As New System.Net.WebClient
 
         Try
@@ -116,9 +116,9 @@ Public Class statusForm
             userpassvalue = "?val=" & System.Net.WebUtility.UrlEncode(user) & ";" & passwort & ";"
             url = url & userpassvalue
             backvalue = wc.DownloadString(url)
-            ImageSet(VerbindungImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+            ImageSet(VerbindungImage, My.Resources.ok)
             firstmark = Mid(backvalue, 1, 1)
-            ImageSet(RennovanTransferImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+            ImageSet(RennovanTransferImage, My.Resources.ok)
             If firstmark = "#" Then
                 backvalue = Mid(backvalue, 2)
                 dataarray = Split(backvalue, ";")
@@ -171,9 +171,9 @@ Public Class statusForm
 
                 softwareversioniteml = dataarray(3)
                 If softwareversioniteml = "1" Then
-                    ImageSet(AktivImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(AktivImage, My.Resources.ok)
                 Else
-                    ImageSet(AktivImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(AktivImage, My.Resources.fehler)
                 End If
                 Dim upgradeversion As Integer = 0
                 statsendcode = dataarray(5)
@@ -187,7 +187,7 @@ Public Class statusForm
                     upgradeversion = 1
                 End If
                 If upgradeversion = 1 Then
-                    ImageSet(VersionImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(VersionImage, My.Resources.fehler)
                     'Delegation zum anzeigen und verbergen des Links starten
                     If Me.InvokeRequired Then
                         Dim d As New DelegationUpgradeLinkLabel(AddressOf UpgradeLinkLabelSet)
@@ -195,7 +195,7 @@ Public Class statusForm
                     End If
 
                 Else
-                    ImageSet(VersionImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(VersionImage, My.Resources.ok)
                     'Delegation zum anzeigen und verbergen des Labels starten (Upgradehinweis)
                     If Me.InvokeRequired Then
                         Dim d As New DelegationUpgradeLabel(AddressOf UpgradeLabelSet)
@@ -224,62 +224,62 @@ Public Class statusForm
                 '##  Lock werte
                 '##################
                 If dataarray(6) = "1" Then
-                    ImageSet(Admin1Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(Admin1Image, My.Resources.fehler)
                 Else
-                    ImageSet(Admin1Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(Admin1Image, My.Resources.ok)
                 End If
 
                 If dataarray(7) = "1" Then
-                    ImageSet(Admin2Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(Admin2Image, My.Resources.fehler)
                 Else
-                    ImageSet(Admin2Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(Admin2Image, My.Resources.ok)
                 End If
 
                 If dataarray(8) = "1" Then
-                    ImageSet(Admin3Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(Admin3Image, My.Resources.fehler)
                 Else
-                    ImageSet(Admin3Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(Admin3Image, My.Resources.ok)
                 End If
 
                 If dataarray(9) = "1" Then
-                    ImageSet(Admin4Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(Admin4Image, My.Resources.fehler)
                 Else
-                    ImageSet(Admin4Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(Admin4Image, My.Resources.ok)
                 End If
 
                 If dataarray(10) = "1" Then
-                    ImageSet(Admin5Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(Admin5Image, My.Resources.fehler)
                 Else
-                    ImageSet(Admin5Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(Admin5Image, My.Resources.ok)
                 End If
 
                 If dataarray(11) = "1" Then
-                    ImageSet(Admin6Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(Admin6Image, My.Resources.fehler)
                 Else
-                    ImageSet(Admin6Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(Admin6Image, My.Resources.ok)
                 End If
 
                 If dataarray(12) = "1" Then
-                    ImageSet(Admin7Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(Admin7Image, My.Resources.fehler)
                 Else
-                    ImageSet(Admin7Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(Admin7Image, My.Resources.ok)
                 End If
 
                 If dataarray(13) = "1" Then
-                    ImageSet(Admin8Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(Admin8Image, My.Resources.fehler)
                 Else
-                    ImageSet(Admin8Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(Admin8Image, My.Resources.ok)
                 End If
 
                 If dataarray(14) = "1" Then
-                    ImageSet(Admin9Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+                    ImageSet(Admin9Image, My.Resources.fehler)
                 Else
-                    ImageSet(Admin9Image, Global.MyRENNOVAN.MyRENNOVAN.Resources.ok)
+                    ImageSet(Admin9Image, My.Resources.ok)
                 End If
 
             End If
         Catch ex As Exception
-            ImageSet(VerbindungImage, Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler)
+            ImageSet(VerbindungImage, My.Resources.fehler)
         End Try
         wc.Dispose()
 

@@ -108,13 +108,13 @@ Friend Module Ui
 
     Public ReadOnly Property Ok As Image
         Get
-            Return Global.MyRENNOVAN.MyRENNOVAN.Resources.ok
+            Return Global.MyRENNOVAN.My.Resources.ok
         End Get
     End Property
 
     Public ReadOnly Property Fehler As Image
         Get
-            Return Global.MyRENNOVAN.MyRENNOVAN.Resources.fehler
+            Return Global.MyRENNOVAN.My.Resources.fehler
         End Get
     End Property
 

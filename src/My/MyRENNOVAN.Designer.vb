@@ -14,7 +14,7 @@ Namespace My
     End Module
 End Namespace
 
-Namespace MyRENNOVAN
+Namespace My.Resources
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
