@@ -62,7 +62,7 @@ Public Class Settingmenu
     End Sub
 
 
-    Private Sub SpracheBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpracheBox.Leave
+    Private Sub SpracheBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpracheBox.Leave
 
         mainForm.setsprache(SpracheBox.SelectedIndex)
 
@@ -238,7 +238,7 @@ Public Class Settingmenu
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showPWDButton.Click
+    Private Sub showPWDButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles showPWDButton.Click
         If PasswordTextBox.PasswordChar = "*" Then
             PasswordTextBox.PasswordChar = ""
             showPWDButton.Text = "***"

@@ -195,7 +195,7 @@ Partial Public Class mainForm
         pictureclick(12)
     End Sub
 
-    Private Sub PictureBox132_Hover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Picture13.MouseHover
+    Private Sub PictureBox13_Hover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Picture13.MouseHover
         Wetterlage.Text = wetter(13)
     End Sub
 
@@ -239,7 +239,7 @@ Partial Public Class mainForm
         picout()
     End Sub
 
-    Private Sub PictureBox16Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Picture16.Click
+    Private Sub PictureBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Picture16.Click
         pictureclick(16)
     End Sub
 
@@ -436,7 +436,7 @@ Partial Public Class mainForm
         WarntextLabel.Visible = False
         warnStatus.Visible = False
     End Sub
-    Private Sub Tempval_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tempval.Leave
+    Private Sub Tempval_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tempval.Leave
         checktemp()
     End Sub
     Sub checktemp()
@@ -488,7 +488,7 @@ Partial Public Class mainForm
         End If
 
     End Sub
-    Private Sub Humval_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Humval.Leave
+    Private Sub Humval_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Humval.Leave
         checkhum()
     End Sub
     Sub checkhum()
@@ -531,7 +531,7 @@ Partial Public Class mainForm
         End If
 
     End Sub
-    Private Sub Baroval_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Baroval.Leave
+    Private Sub Baroval_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Baroval.Leave
         checkbaro()
     End Sub
     Sub checkbaro()
@@ -576,7 +576,7 @@ Partial Public Class mainForm
         End If
 
     End Sub
-    Private Sub Windval_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Windval.Leave
+    Private Sub Windval_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Windval.Leave
         checkwind()
     End Sub
     Sub checkwind()
@@ -641,7 +641,7 @@ Partial Public Class mainForm
             End If
         End If
     End Sub
-    Private Sub Boenval_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Boenval.Leave
+    Private Sub Boenval_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Boenval.Leave
         checkboen()
     End Sub
     Sub checkboen()
@@ -710,7 +710,7 @@ Partial Public Class mainForm
             winddirfehler = 1
         End If
     End Sub
-    Private Sub Regenval_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Regenval.Leave
+    Private Sub Regenval_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Regenval.Leave
         checkregen()
     End Sub
     Sub checkregen()
@@ -808,7 +808,7 @@ Partial Public Class mainForm
     ''' Runs when the note box loses focus. An empty note keeps the warning flagged and sending
     ''' blocked.
     ''' </summary>
-    Private Sub warnTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles warnTextBox.Leave
+    Private Sub warnTextBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles warnTextBox.Leave
         If warnTextBox.Text <> "" Then
             warnfehler = 0
             warnStatus.Image = My.Resources.ok

@@ -19,13 +19,13 @@ Partial Public Class mainForm
             Me.Hide()
         End If
     End Sub
-    Private Sub ÜberToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UeberToolStripMenuItem.Click
+    Private Sub UeberToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UeberToolStripMenuItem.Click
         aboutForm.Show()
         ' The About window opens 30 pixels right of and 150 pixels below the main form.
         aboutForm.Left = Me.Left + 30
         aboutForm.Top = Me.Top + 150
     End Sub
-    Private Sub EinstellungenToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EinstellungenToolStripMenuItem.Click
+    Private Sub EinstellungenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EinstellungenToolStripMenuItem.Click
         Settingmenu.Left = Me.Left
         Settingmenu.Top = Me.Top
         Settingmenu.Show()
@@ -33,7 +33,7 @@ Partial Public Class mainForm
         ' settings window's position.
         Me.Left = -5000
     End Sub
-    Private Sub StatusToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusToolStripMenuItem.Click
+    Private Sub StatusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusToolStripMenuItem.Click
 
         statusForm.Show()
         ' Unlike settings, the status window keeps its own position; Resize moves the main form
@@ -83,7 +83,7 @@ Partial Public Class mainForm
     Private Sub SchneeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchneeToolStripMenuItem.Click
         Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/schnee.php?karte=" & Globaltexte.webmap & "&action=zoom&zoom=80&zoomold=80&x=" & Globaltexte.webmapx & "&y=" & Globaltexte.webmapy & "&up=" & Settingmenu.IDTextBox.Text)
     End Sub
-    Private Sub UnterstützenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnterstuetzenToolStripMenuItem.Click
+    Private Sub UnterstuetzenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnterstuetzenToolStripMenuItem.Click
         ' The donation page depends only on webland, not on the station.
         Process.Start("http://www.weathernet.example/" & Globaltexte.webland & "/donate.php")
     End Sub

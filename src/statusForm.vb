@@ -324,7 +324,7 @@ Public Class statusForm
         Me.Location = mainForm.Location
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles InfoLinkLabel.LinkClicked
+    Private Sub InfoLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles InfoLinkLabel.LinkClicked
         Try
             Dim url As String
             url = Globaltexte.Locklink & "?id=" & Settingmenu.IDTextBox.Text
