@@ -59,8 +59,7 @@ Partial Public Class mainForm
                     ' relative Luftfeuchtigkeit
                     str = Trim(Replace(arrStr(2), "<br>", "",,, CompareMethod.Binary))
                     Try
-                        Dim wluf As Integer = Convert.ToInt32(str, Globalization.NumberFormatInfo.InvariantInfo)
-                        WDhum = wluf
+                        WDhum = Convert.ToInt32(str, Globalization.NumberFormatInfo.InvariantInfo)
                     Catch ex As Exception
                         WDhum = 0
                     End Try
@@ -145,8 +144,7 @@ Partial Public Class mainForm
                     ' Windrichtung
                     str = Trim(Replace(arrStr(6), "<br>", "",,, CompareMethod.Binary))
                     Try
-                        Dim wdir As Integer = Convert.ToInt32(str, Globalization.NumberFormatInfo.InvariantInfo)
-                        WDwindricht = wdir
+                        WDwindricht = Convert.ToInt32(str, Globalization.NumberFormatInfo.InvariantInfo)
                         Windrichtvalue.Visible = True
                         WindrichtBox.Visible = False
                     Catch ex As Exception
@@ -185,8 +183,7 @@ Partial Public Class mainForm
                     ' UV
                     str = Trim(Replace(arrStr(19), "<br>", "",,, CompareMethod.Binary))
                     Try
-                        Dim wuv As Double = Convert.ToDouble(str, Globalization.NumberFormatInfo.InvariantInfo)
-                        WDuv = wuv
+                        WDuv = Convert.ToDouble(str, Globalization.NumberFormatInfo.InvariantInfo)
                     Catch ex As Exception
                         WDuv = 0.0
                     End Try
@@ -194,8 +191,7 @@ Partial Public Class mainForm
                     ' Radiation
                     str = Trim(Replace(arrStr(18), "<br>", "",,, CompareMethod.Binary))
                     Try
-                        Dim wsolar As Double = Convert.ToDouble(str, Globalization.NumberFormatInfo.InvariantInfo)
-                        WDsolar = wsolar
+                        WDsolar = Convert.ToDouble(str, Globalization.NumberFormatInfo.InvariantInfo)
                     Catch ex As Exception
                         WDsolar = 0.0
                     End Try
@@ -258,20 +254,20 @@ Partial Public Class mainForm
                 Baroval.Text = WDbaro
             Case 1 'UK
                 Tempval.Text = WDtemp  '°C
-                Windval.Text = CDbl(Math.Round(WDwindgesch / 3.6, 2))
-                Boenval.Text = CDbl(Math.Round(WDboen / 3.6, 2))
+                Windval.Text = Math.Round(WDwindgesch / 3.6, 2)
+                Boenval.Text = Math.Round(WDboen / 3.6, 2)
                 Regenval.Text = WDregen  'mm
                 Baroval.Text = WDbaro  ' hPa
             Case 2 ' Imperial
-                Tempval.Text = CDbl(Math.Round((WDtemp * 9 / 5) + 32, 2))  ' °F
-                Windval.Text = CDbl(Math.Round(WDwindgesch * 0.621, 2)) ' mph
-                Boenval.Text = CDbl(Math.Round(WDboen * 0.621, 2))  ' mph
-                Regenval.Text = CDbl(Math.Round(WDregen * 0.03937007874015748, 3)) ' inch
-                Baroval.Text = CDbl(Math.Round(WDbaro * 0.0295333727, 2))  ' inHg
+                Tempval.Text = Math.Round((WDtemp * 9 / 5) + 32, 2)  ' °F
+                Windval.Text = Math.Round(WDwindgesch * 0.621, 2) ' mph
+                Boenval.Text = Math.Round(WDboen * 0.621, 2)  ' mph
+                Regenval.Text = Math.Round(WDregen * 0.03937007874015748, 3) ' inch
+                Baroval.Text = Math.Round(WDbaro * 0.0295333727, 2)  ' inHg
             Case 3
                 Tempval.Text = WDtemp  '°C
-                Windval.Text = CDbl(Math.Round(WDwindgesch * 0.621, 2)) ' mph
-                Boenval.Text = CDbl(Math.Round(WDboen * 0.621, 2))  ' mph
+                Windval.Text = Math.Round(WDwindgesch * 0.621, 2) ' mph
+                Boenval.Text = Math.Round(WDboen * 0.621, 2)  ' mph
                 Regenval.Text = WDregen  'mm
                 Baroval.Text = WDbaro  ' hPa
         End Select
@@ -282,47 +278,45 @@ Partial Public Class mainForm
     Public Sub WDuploadbackgroundworker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles WDuploadbackgroundworker.DoWork
 
         Try
-            Dim str1array As String
-            Dim str2array As String
-            Dim strArray As String
+            Dim url As String
+            Dim query As String
+            Dim datum As String
             Dim statusmeldung As String
             Dim akt_zeit As DateTime = Now
             Dim zeit As String = CStr(Hour(akt_zeit)) & ":" & Format(Minute(akt_zeit), "00")
-            strArray = Format(DateAndTime.Day(akt_zeit), "00") & "." & Format(Month(akt_zeit), "00") & "." & CStr(Year(akt_zeit))
+            datum = Format(DateAndTime.Day(akt_zeit), "00") & "." & Format(Month(akt_zeit), "00") & "." & CStr(Year(akt_zeit))
 
 
             Try
 
                 'Stringbildung für Versand im abgesicherten Mode
 
-                str1array = "http://www.wetterportal.example/extern/eingabe_pruefung.php"
-                str2array = "?val=" & WebUtility.UrlEncode(user) & ";" & CStr(passhash) & ";" & CStr(strArray) & ";" & CStr(zeit) & ";" & CStr(WDtemp) & ";" & CStr(WDhum) & ";" & CStr(WDbaro) & ";" & CStr(WDregen) & ";" & CStr(WDwindgesch) & ";" & CStr(WDwindricht) & ";;;;;"
-                str2array = str2array & CStr(WDtendenz) & ";" & CStr(WDboen) & ";" & CStr(WDsolar) & ";" & CStr(WDuv) & ";;;" & CStr(WDsoiltemp) & ";" & CStr(WDrainrate) & ";MyAWEKDL_" & CStr(ProgVersion)
-                str1array = str1array & str2array
+                url = "http://www.wetterportal.example/extern/eingabe_pruefung.php"
+                query = "?val=" & WebUtility.UrlEncode(user) & ";" & passhash & ";" & datum & ";" & zeit & ";" & CStr(WDtemp) & ";" & CStr(WDhum) & ";" & CStr(WDbaro) & ";" & CStr(WDregen) & ";" & CStr(WDwindgesch) & ";" & CStr(WDwindricht) & ";;;;;"
+                query = query & CStr(WDtendenz) & ";" & CStr(WDboen) & ";" & CStr(WDsolar) & ";" & CStr(WDuv) & ";;;" & CStr(WDsoiltemp) & ";" & CStr(WDrainrate) & ";MyAWEKDL_" & ProgVersion
+                url = url & query
 
                 Dim statusDL As String
 
 
                 ' Upload Status auslesen
                 Try
-                    Dim result As String
-                    Dim req As WebRequest = WebRequest.Create(str1array)
+                    Dim req As WebRequest = WebRequest.Create(url)
                     req.Timeout = 500   ' Reuqest Timeout nach 500 ms
                     Dim resp As WebResponse = req.GetResponse()
                     Dim respStream As Stream = resp.GetResponseStream()
                     Dim sr As StreamReader = New StreamReader(respStream)
-                    result = sr.ReadToEnd()
+                    statusDL = sr.ReadToEnd()
                     resp.Close()
 
-                    statusDL = result
                     statusDL = Replace(statusDL, "<br>", "",,, CompareMethod.Binary)
 
-                    statusmeldung = " " & strArray & " " & zeit & " : " & statusDL
+                    statusmeldung = " " & datum & " " & zeit & " : " & statusDL
 
                     statusmeldung = "DirectLink: " & Mid(statusmeldung, 1, 80)
                 Catch ex As Exception
                     statusDL = ""
-                    statusmeldung = strArray & " " & zeit & " : " & Fehlertext5
+                    statusmeldung = datum & " " & zeit & " : " & Fehlertext5
                 End Try
 
                 Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = statusmeldung))
@@ -354,13 +348,13 @@ Partial Public Class mainForm
 
     Private Sub ButtonSenden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSenden.Click
 
-        Dim str1array As String
-        Dim str2array As String
-        Dim strArray As String
+        Dim url As String
+        Dim query As String
+        Dim datum As String
         Dim statusmeldung As String
         Dim akt_zeit As DateTime = Now
         Dim Zeit As String = CStr(Hour(akt_zeit)) & ":" & Format(Minute(akt_zeit), "00")
-        strArray = Format(DateAndTime.Day(akt_zeit), "00") & "." & Format(Month(akt_zeit), "00") & "." & CStr(Year(akt_zeit))
+        datum = Format(DateAndTime.Day(akt_zeit), "00") & "." & Format(Month(akt_zeit), "00") & "." & CStr(Year(akt_zeit))
 
         winddir = WindrichtBox.SelectedIndex
         winddir = winddir * 45
@@ -378,39 +372,34 @@ Partial Public Class mainForm
         warntext = warnTextBox.Text
 
 
-        ' Versand initialisieren
-        Dim wclient As WebClient = New WebClient
-
         'Stringbildung für Versand
         Try
 
 
-            str1array = "http://www.wetterportal.example/extern/eingabe_pruefung.php"
-            str2array = "?val=" & WebUtility.UrlEncode(Settingmenu.UsernameTextBox.Text) & ";" & CStr(MD5StringHash(Settingmenu.PasswordTextBox.Text)) & ";" & CStr(strArray) & ";" & CStr(Zeit) & ";" & CStr(tempStr) & ";" & CStr(humStr) & ";"
-            str2array = str2array & CStr(baroStr) & ";" & CStr(regenStr) & ";" & CStr(windStr) & ";"
-            str2array = str2array & CStr(winddirStr) & ";" & CStr(condStr) & ";" & WebUtility.UrlEncode(warntext) & ";" & CStr(schneeStr) & ";" & ";" & ";" & CStr(boenStr) & ";;;;;;;MyRENNOVAN_" & CStr(ProgVersion)
-            str1array = str1array & str2array
+            url = "http://www.wetterportal.example/extern/eingabe_pruefung.php"
+            query = "?val=" & WebUtility.UrlEncode(Settingmenu.UsernameTextBox.Text) & ";" & MD5StringHash(Settingmenu.PasswordTextBox.Text) & ";" & datum & ";" & Zeit & ";" & tempStr & ";" & humStr & ";"
+            query = query & baroStr & ";" & regenStr & ";" & windStr & ";"
+            query = query & winddirStr & ";" & condStr & ";" & WebUtility.UrlEncode(warntext) & ";" & schneeStr & ";" & ";" & ";" & boenStr & ";;;;;;;MyRENNOVAN_" & ProgVersion
+            url = url & query
             Dim Statusdata As String
 
             ' Upload Status auslesen
             Try
-                Dim result As String
-                Dim req As WebRequest = WebRequest.Create(str1array)
+                Dim req As WebRequest = WebRequest.Create(url)
                 req.Timeout = 500   ' Reuqest Timeout nach 500 ms
                 Dim resp As WebResponse = req.GetResponse()
                 Dim respStream As Stream = resp.GetResponseStream()
                 Dim sr As StreamReader = New StreamReader(respStream)
-                result = sr.ReadToEnd()
+                Statusdata = sr.ReadToEnd()
                 resp.Close()
 
-                Statusdata = result
                 Statusdata = Replace(Statusdata, "<br>", "",,, CompareMethod.Binary)
 
-                statusmeldung = statustext & " " & strArray & " " & Zeit & " : " & Statusdata
+                statusmeldung = statustext & " " & datum & " " & Zeit & " : " & Statusdata
                 statusmeldung = Mid(statusmeldung, 1, 80)
             Catch ex As Exception
                 Statusdata = ""
-                statusmeldung = strArray & " " & Zeit & " : " & Fehlertext5
+                statusmeldung = datum & " " & Zeit & " : " & Fehlertext5
             End Try
 
 
