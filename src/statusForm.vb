@@ -26,9 +26,7 @@ Public Class statusForm
         laststat = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\RENNOVAN\MyRENNOVAN", "laststat", Nothing)
         Try
             Dim showdate As Date = CDate(lasttransfer)
-            Dim showtext As String
-            showtext = CStr("  " & FormatDateTime(showdate, DateFormat.ShortDate) & " - " & FormatDateTime(showdate, DateFormat.LongTime))
-            TransferStatusItem.Text = showtext
+            TransferStatusItem.Text = "  " & FormatDateTime(showdate, DateFormat.ShortDate) & " - " & FormatDateTime(showdate, DateFormat.LongTime)
         Catch ex As Exception
 
         End Try
@@ -57,8 +55,8 @@ Public Class statusForm
         SoftwareTextBox.Text = software
     End Sub
     'Delegation zum Ausgeben der automatischen Übertragungszeit im Instrumentenmenu
-    Private Sub AutoupdatetimeSet(ByVal timestap As String)
-        TransferAutoStatusItem.Text = timestap
+    Private Sub AutoupdatetimeSet(ByVal timestamp As String)
+        TransferAutoStatusItem.Text = timestamp
     End Sub
 
     'Delegation zum Ausgeben des Upgradehinweises im Instrumentenmenu
@@ -101,16 +99,16 @@ Public Class statusForm
             Dim firstmark As String
             Dim backvalue As String
             Dim dataarray() As String
-            Dim serverstatus As String
+            Dim softwarecode As String
             Dim url As String
             Dim userpassvalue As String
             Dim softwareversionstrings() As String
-            Dim softwareversioniteml As String
-            Dim productversion As String = " "
+            Dim kontoaktiv As String
+            Dim software As String = " "
             Dim productversionarray() As String
             Dim autoupdatetimestring As String
             Dim lastuploadinteger As Integer
-            Dim statsendcode As String
+            Dim homepageversionstring As String
 
             url = "http://www.weathernet.example/extern/myawekas.php"
             userpassvalue = "?val=" & System.Net.WebUtility.UrlEncode(user) & ";" & passwort & ";"
@@ -122,62 +120,62 @@ Public Class statusForm
             If firstmark = "#" Then
                 backvalue = Mid(backvalue, 2)
                 dataarray = Split(backvalue, ";")
-                serverstatus = dataarray(1)
-                Select Case serverstatus
+                softwarecode = dataarray(1)
+                Select Case softwarecode
                     Case "-6"
-                        productversion = "Meteohub Direct Link"
+                        software = "Meteohub Direct Link"
                     Case "-5"
-                        productversion = "Sun&Rain Direct Link"
+                        software = "Sun&Rain Direct Link"
                     Case "-4"
-                        productversion = "WSWIN Direct Link"
+                        software = "WSWIN Direct Link"
                     Case "-3"
-                        productversion = "Weather Display Direct Link"
+                        software = "Weather Display Direct Link"
                     Case "-1"
-                        productversion = "WUHU Software"
+                        software = "WUHU Software"
                     Case "0"
-                        productversion = Globaltexte.manualinput
+                        software = Globaltexte.manualinput
                     Case "1"
-                        productversion = "WSWIN rennovan.txt"
+                        software = "WSWIN rennovan.txt"
                     Case "2"
-                        productversion = "Virtual Weather Station (°C, hPa, km/h)"
+                        software = "Virtual Weather Station (°C, hPa, km/h)"
                     Case "3"
-                        productversion = "Weather Display (rennovan.txt)"
+                        software = "Weather Display (rennovan.txt)"
                     Case "4"
-                        productversion = "Davis WeatherLink"
+                        software = "Davis WeatherLink"
                     Case "5"
-                        productversion = "Heavy Weather Station"
+                        software = "Heavy Weather Station"
                     Case "6"
-                        productversion = "Weather Display (clientraw.txt)"
+                        software = "Weather Display (clientraw.txt)"
                     Case "7"
-                        productversion = "Virtual Weather Station (°F, in, mph)"
+                        software = "Virtual Weather Station (°F, in, mph)"
                     Case "8"
-                        productversion = "FreeWX"
+                        software = "FreeWX"
                     Case "9"
-                        productversion = "Cumulus"
+                        software = "Cumulus"
                     Case "10"
-                        productversion = "Webvind"
+                        software = "Webvind"
                     Case "11"
-                        productversion = "Virtual Weather Station (°C, hPa, mph)"
+                        software = "Virtual Weather Station (°C, hPa, mph)"
                     Case "12"
-                        productversion = "wview"
+                        software = "wview"
                     Case "14"
-                        productversion = "Davis WeatherLink IP"
+                        software = "Davis WeatherLink IP"
                 End Select
                 'Software Label (Delegation aufrufen)
                 If Me.InvokeRequired Then
                     Dim d As New DelegationSoftware(AddressOf SoftwareLabelSet)
-                    Me.Invoke(d, "  " & productversion)
+                    Me.Invoke(d, "  " & software)
                 End If
 
-                softwareversioniteml = dataarray(3)
-                If softwareversioniteml = "1" Then
+                kontoaktiv = dataarray(3)
+                If kontoaktiv = "1" Then
                     ImageSet(AktivImage, My.Resources.ok)
                 Else
                     ImageSet(AktivImage, My.Resources.fehler)
                 End If
                 Dim upgradeversion As Integer = 0
-                statsendcode = dataarray(5)
-                softwareversionstrings = Split(statsendcode, ".")
+                homepageversionstring = dataarray(5)
+                softwareversionstrings = Split(homepageversionstring, ".")
                 Dim homepageversion As Integer = 0
                 Dim actuallyversion As Integer = 0
                 productversionarray = Split(Application.ProductVersion, ".")
@@ -208,11 +206,9 @@ Public Class statusForm
                 '##  Berechnung des letzten Uploads
                 Dim referenzdate As Date = CDate("01.01.1970 00:00:00")
                 lastuploadinteger = CInt(dataarray(4))
-                autoupdatetimestring = ""
                 referenzdate = referenzdate.AddSeconds(lastuploadinteger)
                 referenzdate = referenzdate.ToLocalTime()
                 autoupdatetimestring = "  " & FormatDateTime(referenzdate, DateFormat.ShortDate) & " - " & FormatDateTime(referenzdate, DateFormat.LongTime)
-                autoupdatetimestring = autoupdatetimestring.ToString
                 If Me.InvokeRequired Then
                     Dim d As New DelegationUpdatetime(AddressOf AutoupdatetimeSet)
                     Me.Invoke(d, autoupdatetimestring)
