@@ -80,7 +80,6 @@ Public Class Settingmenu
 
         If Not UsernameTextBox.Text = "" And Not PasswordTextBox.Text = "" Then
 
-            Dim client As New System.Net.WebClient
             Dim url As String
             Dim ans As String
             Dim myResult As String
@@ -209,10 +208,7 @@ Public Class Settingmenu
 
             Catch loadError As Exception
                 ' Process the exception raised due to failed remote download. 
-
-                Dim errorText As String
-                errorText = "Fehler: " & loadError.Message
-                ToolStripStatusLabel1.Text = errorText
+                ToolStripStatusLabel1.Text = "Fehler: " & loadError.Message
             End Try
         End If
     End Sub
