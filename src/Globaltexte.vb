@@ -39,7 +39,7 @@ Public Class Globaltexte
     Public Shared WDrainrate As Double
     Public Shared WDuv As Double
     Public Shared WDsolar As Double
-    Public Shared wdtimer As Integer
+    Public Shared WDtimerticker As Integer
     Public Shared wdstatus As Boolean
     Public Shared user As String
     Public Shared passhash As String

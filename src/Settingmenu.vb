@@ -36,7 +36,7 @@ Public Class Settingmenu
             mainForm.WDanzeigenupdate()
         Else
             mainForm.WDtimer.Enabled = False
-            wdtimer = 0
+            WDtimerticker = 0
         End If
 
 

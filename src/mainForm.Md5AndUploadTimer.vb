@@ -14,14 +14,14 @@ Partial Public Class mainForm
     ''' </summary>
     Public Function MD5StringHash(ByVal strString As String) As String
 
-        Dim binHash As Byte()
+        Dim binText As Byte()
         Dim md5 As New System.Security.Cryptography.MD5CryptoServiceProvider
         Dim retVal As String = ""
         Dim strHex As String = ""
         ' ASCII turns every non-ASCII character into "?", so texts that differ only in such
         ' characters get the same hash.
-        binHash = System.Text.Encoding.ASCII.GetBytes(strString)
-        Dim result As Byte() = md5.ComputeHash(binHash)
+        binText = System.Text.Encoding.ASCII.GetBytes(strString)
+        Dim result As Byte() = md5.ComputeHash(binText)
         For i As Integer = 0 To result.Length - 1
             strHex = Hex(result(i))
             ' Hex drops leading zeros, so a byte of 10 gives "A". Padding it to "0A" keeps every
@@ -39,13 +39,13 @@ Partial Public Class mainForm
     ''' </summary>
     Private Sub WDtimer_Tick(sender As System.Object, e As System.EventArgs) Handles WDtimer.Tick
 
-        Globaltexte.wdtimer = Globaltexte.wdtimer + 1
+        Globaltexte.WDtimerticker = Globaltexte.WDtimerticker + 1
         ' The selected interval times 60 is the tick limit: a choice of 5 waits for 300 ticks. If
         ' nothing is selected, CInt(Nothing) is 0, so every tick meets the limit.
-        If Globaltexte.wdtimer >= CInt(Settingmenu.WDuploadintervalComboBox.SelectedItem) * 60 Then
+        If Globaltexte.WDtimerticker >= CInt(Settingmenu.WDuploadintervalComboBox.SelectedItem) * 60 Then
             ' The counter is reset before the check, so the next interval starts even if the check
             ' or upload fails.
-            Globaltexte.wdtimer = 0
+            Globaltexte.WDtimerticker = 0
             WDfilecheck()
             If wdstatus = True Then
                 WDupload()
